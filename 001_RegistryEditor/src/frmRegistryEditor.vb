@@ -105,4 +105,8 @@ Public Class frmRegistryEditor
     Private Sub btnSaveRegistryEntries_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveRegistryEntries.Click
         SaveRegistryValues()
     End Sub
+
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+        Me.Close()
+    End Sub
 End Class

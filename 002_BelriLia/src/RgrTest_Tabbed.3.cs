@@ -1,6 +1,5 @@
 using System;
 using System.Windows.Forms;
-using LBUSB.LB_API1_DotNet;
 
 
 namespace BelriLia

@@ -1,0 +1,19 @@
+' Test helper: finds a form's controls by name, as a user sees them, and presses buttons.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module FormDriver
+
+    Public Function Ctl(Of T As Control)(ByVal form As Form, ByVal name As String) As T
+        Return CType(form.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ''' <summary>Brings the button's tab page to the front, then clicks the button.</summary>
+    Public Sub Click(ByVal form As Form, ByVal name As String)
+        Dim btn As Button = Ctl(Of Button)(form, name)
+        Dim page As TabPage = TryCast(btn.Parent, TabPage)
+        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = page
+        btn.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+End Module
