@@ -10,8 +10,11 @@ Public Module FormDriver
     ''' <summary>Brings the button's tab page to the front, then clicks the button.</summary>
     Public Sub Click(ByVal form As Form, ByVal name As String)
         Dim btn As Button = Ctl(Of Button)(form, name)
-        Dim page As TabPage = TryCast(btn.Parent, TabPage)
-        If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = page
+        Dim parent As Control = btn.Parent
+        While parent IsNot Nothing
+            If TypeOf parent Is TabPage Then CType(parent.Parent, TabControl).SelectedTab = CType(parent, TabPage)
+            parent = parent.Parent
+        End While
         btn.PerformClick()
         Application.DoEvents()
     End Sub
