@@ -19,4 +19,11 @@ Public Module FormDriver
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Selects a row of a list box and clicks it.</summary>
+    Public Sub ClickItem(ByVal form As Form, ByVal name As String, ByVal row As Integer)
+        Dim list As ListBox = Ctl(Of ListBox)(form, name)
+        list.SelectedIndex = row
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
+    End Sub
+
 End Module
