@@ -9,7 +9,10 @@ Public Class RgrTst_SetPulseRef
         Me.Close()
     End Sub
 
-    Friend Property PlsRef() As Double
+    ''' <summary>The sensor's address, only kept for the caller.</summary>
+    Public Property Addr As Integer
+
+    Public Property Pulse() As Double
         Set(ByVal value As Double)
             ' Peak, pulse and average accept -200 to 200; values outside that throw, and NaN or
             ' infinity fails in CDec.
@@ -20,7 +23,7 @@ Public Class RgrTst_SetPulseRef
         End Get
     End Property
 
-    Friend Property PkRef() As Double
+    Public Property Peak() As Double
         Set(ByVal value As Double)
             udPeak.Value = CDec(value)
         End Set
@@ -29,7 +32,7 @@ Public Class RgrTst_SetPulseRef
         End Get
     End Property
 
-    Friend Property AvgRef() As Double
+    Public Property Avg() As Double
         Set(ByVal value As Double)
             udAvg.Value = CDec(value)
         End Set
@@ -38,7 +41,7 @@ Public Class RgrTst_SetPulseRef
         End Get
     End Property
 
-    Friend Property DCRef() As Double
+    Public Property DCRef() As Double
         Set(ByVal value As Double)
             ' udDC keeps the default range of 0 to 100 with no decimals, so a duty cycle outside
             ' that throws ArgumentOutOfRangeException.
