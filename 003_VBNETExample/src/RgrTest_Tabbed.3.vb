@@ -390,7 +390,6 @@ Partial Public Class RgrTest_Tabbed
 
         Using dlg As New RgrTst_SetGetResponse
             dlg.Response = resp
-            dlg.numPts = numPts
 
             If dlg.ShowDialog(Me) <> DialogResult.OK Then
                 lblLB_SetResponse.Text = MSG_CANCELLED

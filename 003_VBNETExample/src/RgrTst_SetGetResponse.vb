@@ -1,6 +1,6 @@
 ''' <summary>
-''' Edits a sensor's frequency response: the caller fills Response and numPts, and after OK reads
-''' back the edited points and their count. Cancel (or closing) leaves both as they were.
+''' Edits a sensor's frequency response: the caller fills Response, and after OK reads back the
+''' edited points and their count, numPts. Cancel (or closing) leaves both as they were.
 ''' </summary>
 Public Class RgrTst_SetGetResponse
 
@@ -8,8 +8,10 @@ Public Class RgrTst_SetGetResponse
     Public numPts As Integer
 
     Private Sub RgrTst_SetGetResponse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        For i As Integer = 0 To numPts - 1
-            dgvResponse.Rows.Add(Response(i).Frequency, Response(i).Response)
+        ' The sensor's points fill Response from its start; the unused entries after them are zero.
+        For Each pt As LB2_Declarations.ResponsePoints In Response
+            If pt.Frequency <= 0 Then Exit For
+            dgvResponse.Rows.Add(pt.Frequency, pt.Response)
         Next
     End Sub
 

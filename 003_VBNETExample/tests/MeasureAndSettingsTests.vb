@@ -250,7 +250,7 @@ Public Class MeasureAndSettingsTests
             Dim shown As Object() = Nothing
             OnDialog(Of RgrTst_SetGetResponse)(Sub(d)
                                                    Dim rows As DataGridViewRowCollection = Ctl(Of DataGridView)(d, "dgvResponse").Rows
-                                                   shown = {d.numPts, rows(2).Cells(0).Value, rows(2).Cells(1).Value}
+                                                   shown = {rows.Count - 1, rows(2).Cells(0).Value, rows(2).Cells(1).Value}
                                                    Ctl(Of Button)(d, "Cancel_Button").PerformClick()
                                                End Sub)
             Click(form, "btnLB_SetResponse")
