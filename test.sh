@@ -2,7 +2,7 @@
 # Builds every part and runs all the tests (xunit's console runner under Mono, on an Xvfb display).
 set -euo pipefail
 cd "$(dirname "$0")"
-tests="001_RegistryEditor/tests/RegistryEditor.Tests.vbproj 003_VBNETExample/tests/VBNETExample.Tests.vbproj"
+tests="001_RegistryEditor/tests/RegistryEditor.Tests.vbproj 003_VBNETExample/tests/VBNETExample.Tests.vbproj 002_BelriLia/tests/BelriLia.Tests.csproj"
 runner="$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 home=$(mktemp -d)   # the tests' own HOME: Mono keeps the current user's registry under it
 passed=0 failed=0 status=0

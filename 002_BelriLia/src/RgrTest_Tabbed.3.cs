@@ -778,9 +778,9 @@ namespace BelriLia
 	
 			// get the reference
 			rslt = LB_API2_Declarations.LB_GetPulseReference(addr, ref pulse, ref peak, ref avg, ref dcRef, ref units);
-			// Only a negative result ends the handler here. Zero and positive results both go on
-			// to the dialog.
-			if(rslt < 0)
+			// A result below 1 (failure) ends the handler here; only a success goes on to the
+			// dialog.
+			if(rslt < 1)
 			{
 				lblLB_SetPulseReference.Text = "Error on get...";
 				return;
@@ -816,7 +816,7 @@ namespace BelriLia
 
 			// set the reference
 			rslt = LB_API2_Declarations.LB_SetPulseReference(addr, pulse, peak, avg, dcRef, units);
-			if(rslt < 0)
+			if(rslt < 1)
 			{
 				lblLB_SetPulseReference.Text = "Error on set...";
 				return;
@@ -844,7 +844,7 @@ namespace BelriLia
 			// After this check the read-back is compared with exact double equality, so success
 			// needs the sensor to return exactly what was sent. Any rounding on its side shows as
 			// failed.
-			if(rslt < 0)
+			if(rslt < 1)
 			{
 				lblLB_SetPulseReference.Text = "Error on get check...";
 				return;

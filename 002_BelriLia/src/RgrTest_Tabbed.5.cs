@@ -625,7 +625,6 @@ namespace BelriLia
             else
             {
                 DisplayInfo = "Error - PP_GetPulseEdgesPosition";
-                return;
             }
             lblPulseEdgesPos.Text = DisplayInfo;
         }
@@ -644,7 +643,6 @@ namespace BelriLia
             else
             {
                 DisplayInfo = "Error - PP_GetPulseEdgesTime";
-                return;
             }
             lblPulseEdgesTime.Text = DisplayInfo;
         }
