@@ -3,6 +3,15 @@
 
 Public Module FormDriver
 
+    ''' <summary>The main form that the program's VB application framework creates at start.</summary>
+    Public Function StartupForm(ByVal program As Reflection.Assembly) As Form
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance
+        Dim appType As Type = program.GetTypes().Single(Function(t) t.Name = "MyApplication")
+        Dim app As Object = Activator.CreateInstance(appType, True)
+        appType.GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        Return CType(appType.GetProperty("MainForm", flags).GetValue(app), Form)
+    End Function
+
     Public Function Ctl(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function

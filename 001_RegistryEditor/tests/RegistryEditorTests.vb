@@ -26,10 +26,7 @@ Public Class RegistryEditorTests
 
     <Fact>
     Public Sub StartupFormIsTheEditor()
-        Dim appType As Type = GetType(frmRegistryEditor).Assembly.GetType("RegistryEditor.My.MyApplication")
-        Dim app As Object = Activator.CreateInstance(appType, True)
-        appType.GetMethod("OnCreateMainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app, Nothing)
-        Assert.IsType(Of frmRegistryEditor)(appType.GetProperty("MainForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(app))
+        Assert.IsType(Of frmRegistryEditor)(StartupForm(GetType(frmRegistryEditor).Assembly))
     End Sub
 
     <Fact>

@@ -1931,7 +1931,7 @@ Partial Class RgrTest_Tabbed
         Me.btnGetDutyCycleEnabled.Name = "btnGetDutyCycleEnabled"
         Me.btnGetDutyCycleEnabled.Size = New System.Drawing.Size(141, 23)
         Me.btnGetDutyCycleEnabled.TabIndex = 193
-        Me.btnGetDutyCycleEnabled.Text = "GetAutoPulseEnabled"
+        Me.btnGetDutyCycleEnabled.Text = "GetDutyCycleEnabled"
         Me.btnGetDutyCycleEnabled.UseVisualStyleBackColor = True
         '
         'btnSetDutyCycleEnabled

@@ -21,6 +21,15 @@ Public Class IndexAddressTests
     End Function
 
     <Fact>
+    Public Sub TheHarnessStartsAndCloseEndsIt()
+        Dim main As Form = StartupForm(GetType(RgrTest_Tabbed).Assembly)
+        Assert.IsType(Of RgrTest_Tabbed)(main)
+        main.Show()
+        Click(main, "btnClose")
+        Assert.True(main.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub SensorCountAndListShowTheConnectedSensors()
         Assert.Equal("2", Shown("btnLB_SensorCount", "lblLB_SensorCount"))
         Dim list As ListBox = Ctl(Of ListBox)(form, "lstLB_SensorList")
