@@ -18,12 +18,10 @@ public class FirstTabsTests
         return f;
     }
 
-    static string Text(Form f, string name) => FormDriver.Text(f, name);   // f.Text(...) names the property
-
     // Clicks btn+name (button49 as is) and reads lbl+name, or the control given.
     static string Do(Form f, string name, string read = null)
     {
-        FormDriver.Click(f, name.StartsWith("button") ? name : "btn" + name);
+        Click(f, name.StartsWith("button") ? name : "btn" + name);
         return Text(f, read ?? "lbl" + name);
     }
 
@@ -95,7 +93,7 @@ public class FirstTabsTests
     public void CloseAllClosesTheForm()
     {
         var f = FormDriver.Start();
-        FormDriver.Click(f, "btnCloseAll");
+        Click(f, "btnCloseAll");
         Assert.True(f.IsDisposed);
     }
 

@@ -18,7 +18,7 @@ static class FormDriver
         (T)form.Controls.Find(name, true).Single();
 
     /// <summary>Brings the button's tab page to the front, then clicks the button.</summary>
-    public static void Click(this Form form, string name)
+    public static void Click(Form form, string name)
     {
         var btn = form.Ctl<Button>(name);
         for (var p = btn.Parent; p != null; p = p.Parent)
@@ -27,5 +27,5 @@ static class FormDriver
         Application.DoEvents();
     }
 
-    public static string Text(this Form form, string name) => form.Ctl<Control>(name).Text;
+    public static string Text(Form form, string name) => form.Ctl<Control>(name).Text;
 }

@@ -22,9 +22,6 @@ public class ProfileTabsTests : IDisposable
         return f;
     }
 
-    // Form's Click event and Text property hide FormDriver's extensions of those names.
-    static void Click(Form f, string btn) => FormDriver.Click(f, btn);
-    static string Lbl(Form f, string name) => FormDriver.Text(f, name);
 
     static void Set(Form f, string btn, string input, decimal v)
     {
@@ -85,10 +82,10 @@ public class ProfileTabsTests : IDisposable
     {
         using var f = Open();
         Click(f, "btnPPInitializeSensor_Addr");
-        Assert.Equal("Success", Lbl(f, "lblPPInitializeSensor_Addr"));
+        Assert.Equal("Success", Text(f, "lblPPInitializeSensor_Addr"));
         Click(f, "btnPP_GetTraceLength");
-        Assert.Equal("500 : Success", Lbl(f, "lblPP_GetTraceLength"));
-        string L(string b) => Lbl(f, "lbl" + b.Substring(3).Replace("PP_SetSweepT", "SetSweepT"));
+        Assert.Equal("500 : Success", Text(f, "lblPP_GetTraceLength"));
+        string L(string b) => Text(f, "lbl" + b.Substring(3).Replace("PP_SetSweepT", "SetSweepT"));
         foreach (var (set, input, v, get, shown) in new[] {
             ("btnPP_SetSweepTime", "cboSetSweepTime", 3m, "btnGetSweepTime", "100 usec : Success"),
             ("btnPP_SetSweepDelay", "udPP_SetSweepDelay_Delay", 2500m, "btnPP_GetSweepDelay", "2500 : Success"),
@@ -114,7 +111,7 @@ public class ProfileTabsTests : IDisposable
         using var f = Open();
         Prepare(f);
         Click(f, "btnPP_GetTrace");
-        Assert.Equal("Sweep taken at addr 5 array sized to 500 points and 500 points were retrived", Lbl(f, "lblPP_GetTrace"));
+        Assert.Equal("Sweep taken at addr 5 array sized to 500 points and 500 points were retrived", Text(f, "lblPP_GetTrace"));
         var list = f.Ctl<ListBox>("lstPP_GetTrace").Items;
         Assert.Equal((501, "    49     -70.000", "    50      10.000"), (list.Count, list[50], list[51]));
         Click(f, "btnCopy");
@@ -130,10 +127,10 @@ public class ProfileTabsTests : IDisposable
         Prepare(f);
         Set(f, "btnPP_SetTriggerSoure", "cboPP_SetTriggerSoure", 2); // EXT_TTL while TTL trigger-in is disabled
         Assert.Equal("Result = 0, Lenght = 500", Answer(f, () => Click(f, "btnPP_GetTrace")));
-        Assert.Equal("Unable to take a sweep and get the trace from addr 5", Lbl(f, "lblPP_GetTrace"));
+        Assert.Equal("Unable to take a sweep and get the trace from addr 5", Text(f, "lblPP_GetTrace"));
         Assert.Single(f.Ctl<ListBox>("lstPP_GetTrace").Items);
         Click(f, "cmdDiagSweep");
-        Assert.Equal(("Error: 1", ""), (Lbl(f, "lblDiagSweepFail"), Lbl(f, "lblDiagSweepPass")));
+        Assert.Equal(("Error: 1", ""), (Text(f, "lblDiagSweepFail"), Text(f, "lblDiagSweepPass")));
     }
 
     [Fact]
@@ -142,19 +139,19 @@ public class ProfileTabsTests : IDisposable
         using var f = Open();
         Prepare(f);
         Click(f, "btnPP_CurrTrace2AnalysisTrace_Mrks");
-        Assert.Equal("Success", Lbl(f, "lblPP_CurrTrace2AnalysisTrace_Mrks"));
+        Assert.Equal("Success", Text(f, "lblPP_CurrTrace2AnalysisTrace_Mrks"));
         Click(f, "btnPP_GetAnalysisTraceLength");
-        Assert.Equal("500 : Success", Lbl(f, "lblPP_GetAnalysisTraceLength"));
+        Assert.Equal("500 : Success", Text(f, "lblPP_GetAnalysisTraceLength"));
         foreach (var p in new[] { "Idx", "Val" })
         {
             Click(f, p == "Idx" ? "btnPP_GetPeaks_Idx" : "btnPP_GetPeaksFromTr_Val");
             var pk = f.Ctl<ListBox>("lstPP_GetPeaks_" + p).Items;
-            Assert.Equal(("Count = 5", "    50     10.00 dBm", "   450     10.00 dBm"), (Lbl(f, $"lblPP_GetPeaks_{p}_Count"), pk[0], pk[4]));
+            Assert.Equal(("Count = 5", "    50     10.00 dBm", "   450     10.00 dBm"), (Text(f, $"lblPP_GetPeaks_{p}_Count"), pk[0], pk[4]));
         }
         // Marker 0 moves; the pulses are identical, so there is no higher or lower one.
         foreach (var b in new[] { "ToLastPk", "PrevPk", "ToPk", "ToFirstPk", "ToLowestPk", "NextPk", "PkHigher", "PkLower" })
             Click(f, "btnPP_Marker" + b);
-        string L(string b) => Lbl(f, "lblPP_Marker" + b);
+        string L(string b) => Text(f, "lblPP_Marker" + b);
         Assert.Equal(("Idx = 450  10.0 dBm  400.0E+00", "Idx = 350  10.0 dBm  300.0E+00", "Idx = 150  10.0 dBm  100.0E+00"), (L("ToLastPk"), L("PrevPk"), L("NextPk")));
         Assert.All(new[] { L("ToPk"), L("ToFirstPk"), L("ToLowestPk") }, s => Assert.StartsWith("Idx = 50  10.0 dBm  ", s));
         Assert.Equal(("Failed", "Failed"), (L("PkHigher"), L("PkLower")));
@@ -167,14 +164,14 @@ public class ProfileTabsTests : IDisposable
             Click(f, b);
         Assert.Equal(new[] { "Success", "MKR_DELTA", "Success", "49  -70.0", "-1.00 usec:   -70.0", "-70.0 dBm", "-80.0 dBm", "-101.00 usec:   -80.0" },
             new[] { "lblPP_SetMarkerMode", "lblPP_GetMarkerMode", "lblSetGetMarkerPosition", "lblGetMarkerPosition", "lblGetMarkerTime",
-                    "lblGetMarkerAmp", "lblGetMarkerDeltaAmp", "lblGetDeltaMarkerTime" }.Select(n => Lbl(f, n)));
+                    "lblGetMarkerAmp", "lblGetMarkerDeltaAmp", "lblGetDeltaMarkerTime" }.Select(n => Text(f, n)));
         Set(f, "btnSetGetMarkerPosition", "udSetGetMarkerPosition", 500); // past the 500-point analysis trace
-        Assert.Equal("Failed", Lbl(f, "lblSetGetMarkerPosition"));
+        Assert.Equal("Failed", Text(f, "lblSetGetMarkerPosition"));
         Set(f, "btnPP_SetMarkerMode", "cboPP_SetMarkerMode", 0);
         // Edges of the first pulse at 50 % of the top: points 50 to 59, 0 to 9 us.
         Click(f, "btnPP_GetPulseEdgesPosition");
         Click(f, "btnPP_GetPulseEdgesTime");
-        Assert.Equal(("Left: 50    Right: 59", "Left: 0.000usec    Right: 9.000usec"), (Lbl(f, "lblPulseEdgesPos"), Lbl(f, "lblPulseEdgesTime")));
+        Assert.Equal(("Left: 50    Right: 59", "Left: 0.000usec    Right: 9.000usec"), (Text(f, "lblPulseEdgesPos"), Text(f, "lblPulseEdgesTime")));
     }
 
     [Fact]
@@ -183,10 +180,10 @@ public class ProfileTabsTests : IDisposable
         using var f = Open();
         Prepare(f);
         Click(f, "btnPP_CurrTrace2AnalysisTrace");
-        Assert.Equal("Success", Lbl(f, "lblPP_CurrTrace2AnalysisTrace"));
+        Assert.Equal("Success", Text(f, "lblPP_CurrTrace2AnalysisTrace"));
         Click(f, "btnPP_GetGateOverShoot");
         Click(f, "btnPP_GetGatePulsePower");
-        Assert.Equal(("Success: 0.000 dB", "Success: 10.000 dB"), (Lbl(f, "lblPP_GetGateOverShoot"), Lbl(f, "lblPP_GetGatePulsePower")));
+        Assert.Equal(("Success: 0.000 dB", "Success: 10.000 dB"), (Text(f, "lblPP_GetGateOverShoot"), Text(f, "lblPP_GetGatePulsePower")));
     }
 
     [Fact]
@@ -197,11 +194,11 @@ public class ProfileTabsTests : IDisposable
         foreach (var o in new[] { "RecorderOutOption", "BestMatchOpt", "TriggerOpt", "FilterOpt", "ModelNumber" })
         {
             Set(f, "btnLB_Set" + o, "cboLB_Set" + o, 1);
-            Assert.Equal("Failed", Lbl(f, "lblLB_Set" + o));
+            Assert.Equal("Failed", Text(f, "lblLB_Set" + o));
         }
         f.Ctl<Control>("txtLB_SetSerialNumber").Text = "100999";
         Assert.Equal("Error occurred while setting the serial number...", Answer(f, () => Click(f, "btnLB_SetSerialNumber")));
-        Assert.Equal("Failed", Lbl(f, "lblLB_SetSerialNumber"));
+        Assert.Equal("Failed", Text(f, "lblLB_SetSerialNumber"));
     }
 
     [Fact]
@@ -217,7 +214,7 @@ public class ProfileTabsTests : IDisposable
         Assert.StartsWith("Serial number must be exactly 6 characters...\n", Answer(f, () => Click(f, "btnLB_SetSerialNumber")));
         f.Ctl<Control>("txtSerNo").Text = "10023";
         Assert.StartsWith("Serial number must be exactly 6 characters...re-enter", Answer(f, () => Click(f, "btnLB_SetFilterOpt")));
-        Assert.Equal(("", ""), (Lbl(f, "lblLB_SetFilterOpt"), Lbl(f, "lblLB_SetSerialNumber")));
+        Assert.Equal(("", ""), (Text(f, "lblLB_SetFilterOpt"), Text(f, "lblLB_SetSerialNumber")));
     }
 
     [Fact]
@@ -236,11 +233,11 @@ public class ProfileTabsTests : IDisposable
     {
         using var f = Open();
         Assert.Equal("Browse For Folder", Answer(f, () => Click(f, "btnBrowse"))); // picks the dialog's first folder
-        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Lbl(f, "txtPath"));
+        Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Text(f, "txtPath"));
         f.Ctl<Control>("txtPath").Text = Directory.CreateDirectory(dir).FullName;
         Click(f, "btnNewDefault");
-        Assert.Matches(@"^100231_20\d{6}_\d{6}\.txt$", Lbl(f, "txtFileName"));
-        file = dir + "\\" + Lbl(f, "txtFileName");
+        Assert.Matches(@"^100231_20\d{6}_\d{6}\.txt$", Text(f, "txtFileName"));
+        file = dir + "\\" + Text(f, "txtFileName");
         f.Ctl<CheckBox>("chkLog2File").Checked = true;
         Click(f, "btnLB_DiagCW");
         Click(f, "btnLB_DiagCW");
@@ -296,13 +293,13 @@ public class ProfileTabsTests : IDisposable
         using var f = Open();
         Set(f, "btnPP_SetTriggerSoure", "cboPP_SetTriggerSoure", 0);
         Click(f, "cmdDiagSweep");
-        Assert.Equal("Success: 1", Lbl(f, "lblDiagSweepPass"));
+        Assert.Equal("Success: 1", Text(f, "lblDiagSweepPass"));
         f.Ctl<RadioButton>("rbDiagCont").PerformClick();
-        Assert.Equal((" - success: 0", " - error: 0", false), (Lbl(f, "lblDiagSweepPass"), Lbl(f, "lblDiagSweepFail"), f.Ctl<Button>("cmdDiagSweep").Enabled));
-        Assert.True(Pump(() => Lbl(f, "lblDiagSweepPass") == "Success: 2"));
+        Assert.Equal((" - success: 0", " - error: 0", false), (Text(f, "lblDiagSweepPass"), Text(f, "lblDiagSweepFail"), f.Ctl<Button>("cmdDiagSweep").Enabled));
+        Assert.True(Pump(() => Text(f, "lblDiagSweepPass") == "Success: 2"));
         f.Ctl<RadioButton>("rbDiagSgl").PerformClick();
-        var shown = Lbl(f, "lblDiagSweepPass");
-        Assert.False(Pump(() => Lbl(f, "lblDiagSweepPass") != shown, 400));
+        var shown = Text(f, "lblDiagSweepPass");
+        Assert.False(Pump(() => Text(f, "lblDiagSweepPass") != shown, 400));
         Assert.True(f.Ctl<Button>("cmdDiagSweep").Enabled);
     }
 }
