@@ -16,6 +16,10 @@ Public Module FormDriver
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
+    Public Function Text(ByVal form As Form, ByVal name As String) As String
+        Return form.Controls.Find(name, True).Single().Text
+    End Function
+
     ''' <summary>Brings the button's tab page to the front, then clicks the button.</summary>
     Public Sub Click(ByVal form As Form, ByVal name As String)
         Dim btn As Button = Ctl(Of Button)(form, name)

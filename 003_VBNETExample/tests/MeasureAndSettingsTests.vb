@@ -9,10 +9,6 @@ Public Class MeasureAndSettingsTests
         Return form
     End Function
 
-    Private Shared Function Text(ByVal form As Form, ByVal name As String) As String
-        Return form.Controls.Find(name, True).Single().Text
-    End Function
-
     ''' <summary>Runs act on the dialog of type T as soon as it is open (it must close it).</summary>
     Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T))
         Dim tmr As New Timer With {.Interval = 50}
