@@ -248,11 +248,16 @@ namespace BelriLia
             this.btnClear = new System.Windows.Forms.Button();
             this.lstOptions = new System.Windows.Forms.ListBox();
             this.lblCurrMN = new System.Windows.Forms.Label();
+            this.label21 = new System.Windows.Forms.Label();
             this.udAddress = new System.Windows.Forms.NumericUpDown();
+            this.label20 = new System.Windows.Forms.Label();
             this.udIndex = new System.Windows.Forms.NumericUpDown();
+            this.label19 = new System.Windows.Forms.Label();
             this.txtSerNo = new System.Windows.Forms.TextBox();
+            this.label18 = new System.Windows.Forms.Label();
             this.chkAutoFill = new System.Windows.Forms.CheckBox();
             this.lstLB_SensorList = new System.Windows.Forms.ListBox();
+            this.label1 = new System.Windows.Forms.Label();
             this.btnLB_SensorList = new System.Windows.Forms.Button();
             this.lblLB_SensorCount = new System.Windows.Forms.Label();
             this.btnLB_SensorCount = new System.Windows.Forms.Button();
@@ -266,10 +271,14 @@ namespace BelriLia
             this.lblLB_GetSerNo_Idx = new System.Windows.Forms.Label();
             this.btnLB_GetSerNo_Idx = new System.Windows.Forms.Button();
             this.lblLB_IsSensorConnected_Addr = new System.Windows.Forms.Label();
+            this.label14 = new System.Windows.Forms.Label();
             this.udLB_IsSensorConnected_Addr = new System.Windows.Forms.NumericUpDown();
+            this.label10 = new System.Windows.Forms.Label();
             this.btnLB_IsSensorConnected_Addr = new System.Windows.Forms.Button();
             this.txtLB_IsSensorConnected_SN = new System.Windows.Forms.TextBox();
+            this.label12 = new System.Windows.Forms.Label();
             this.lblLB_IsSensorConnected_SN = new System.Windows.Forms.Label();
+            this.label11 = new System.Windows.Forms.Label();
             this.btnLB_IsSensorConnected_SN = new System.Windows.Forms.Button();
             this.lblLB_GetModelNumber_Addr = new System.Windows.Forms.Label();
             this.btnLB_GetModelNumber_Addr = new System.Windows.Forms.Button();
@@ -314,28 +323,38 @@ namespace BelriLia
             this.btnLB_GetAddress_SN = new System.Windows.Forms.Button();
             this.tabInitCW = new System.Windows.Forms.TabPage();
             this.lblBurstMin = new System.Windows.Forms.Label();
+            this.label81 = new System.Windows.Forms.Label();
             this.chkBurstTrigExt = new System.Windows.Forms.CheckBox();
             this.lblBurstAvg = new System.Windows.Forms.Label();
+            this.label80 = new System.Windows.Forms.Label();
             this.udBurstTime = new System.Windows.Forms.NumericUpDown();
+            this.label78 = new System.Windows.Forms.Label();
             this.udBurstDelay = new System.Windows.Forms.NumericUpDown();
+            this.label77 = new System.Windows.Forms.Label();
             this.lblBurstPeak = new System.Windows.Forms.Label();
+            this.label79 = new System.Windows.Forms.Label();
             this.button49 = new System.Windows.Forms.Button();
             this.lblLB_GetAverages = new System.Windows.Forms.Label();
             this.lblLB_SetFrequency = new System.Windows.Forms.Label();
             this.ckPulsePF = new System.Windows.Forms.CheckBox();
             this.ckCWPF = new System.Windows.Forms.CheckBox();
             this.cboLB_SetMeasurementPowerUnits = new System.Windows.Forms.ComboBox();
+            this.label2 = new System.Windows.Forms.Label();
             this.lblLB_GetMeasurementPowerUnits = new System.Windows.Forms.Label();
             this.btnLB_GetMeasurementPowerUnits = new System.Windows.Forms.Button();
             this.lblLB_SetMeasurementPowerUnits = new System.Windows.Forms.Label();
             this.btnLB_SetMeasurementPowerUnits = new System.Windows.Forms.Button();
             this.txtLB_GetAverages = new System.Windows.Forms.TextBox();
+            this.label3 = new System.Windows.Forms.Label();
             this.txtLB_SetAverages = new System.Windows.Forms.TextBox();
+            this.label4 = new System.Windows.Forms.Label();
             this.btnLB_GetAverages = new System.Windows.Forms.Button();
             this.lblLB_SetAverages = new System.Windows.Forms.Label();
             this.btnLB_SetAverages = new System.Windows.Forms.Button();
             this.txtLB_GetFrequency = new System.Windows.Forms.TextBox();
+            this.label6 = new System.Windows.Forms.Label();
             this.txtLB_SetFrequency = new System.Windows.Forms.TextBox();
+            this.label5 = new System.Windows.Forms.Label();
             this.lblLB_GetFrequency = new System.Windows.Forms.Label();
             this.btnLB_GetFrequency = new System.Windows.Forms.Button();
             this.btnLB_SetFrequency = new System.Windows.Forms.Button();
@@ -455,11 +474,13 @@ namespace BelriLia
             this.btnGetRecorderOutEnabled = new System.Windows.Forms.Button();
             this.btnSetRecorderOutEnabled = new System.Windows.Forms.Button();
             this.udSetRecorderOutSetup_One = new System.Windows.Forms.NumericUpDown();
+            this.label8 = new System.Windows.Forms.Label();
             this.btnGetRecorderOutSetup = new System.Windows.Forms.Button();
             this.lblGetRecorderOutSetup = new System.Windows.Forms.Label();
             this.btnSetRecorderOutSetup = new System.Windows.Forms.Button();
             this.lblSetRecorderOutSetup = new System.Windows.Forms.Label();
             this.udSetRecorderOutSetup_Zero = new System.Windows.Forms.NumericUpDown();
+            this.label7 = new System.Windows.Forms.Label();
             this.tmrLB_MeasureCW = new System.Windows.Forms.Timer(this.components);
             this.tmrLB_MeasurePulse = new System.Windows.Forms.Timer(this.components);
             this.tt = new System.Windows.Forms.ToolTip(this.components);
@@ -695,9 +716,13 @@ namespace BelriLia
             this.grpCurrentDevice.Controls.Add(this.btnClear);
             this.grpCurrentDevice.Controls.Add(this.lstOptions);
             this.grpCurrentDevice.Controls.Add(this.lblCurrMN);
+            this.grpCurrentDevice.Controls.Add(this.label21);
             this.grpCurrentDevice.Controls.Add(this.udAddress);
+            this.grpCurrentDevice.Controls.Add(this.label20);
             this.grpCurrentDevice.Controls.Add(this.udIndex);
+            this.grpCurrentDevice.Controls.Add(this.label19);
             this.grpCurrentDevice.Controls.Add(this.txtSerNo);
+            this.grpCurrentDevice.Controls.Add(this.label18);
             this.grpCurrentDevice.Location = new System.Drawing.Point(361, 12);
             this.grpCurrentDevice.Name = "grpCurrentDevice";
             this.grpCurrentDevice.Size = new System.Drawing.Size(444, 176);
@@ -726,6 +751,14 @@ namespace BelriLia
             this.lblCurrMN.Size = new System.Drawing.Size(80, 23);
             this.lblCurrMN.Text = "-";
             // 
+            // label21
+            // 
+            this.label21.Location = new System.Drawing.Point(14, 29);
+            this.label21.Name = "label21";
+            this.label21.Size = new System.Drawing.Size(66, 13);
+            this.label21.Text = "Model No.";
+            this.label21.TextAlign = System.Drawing.ContentAlignment.MiddleRight;
+            // 
             // udAddress
             // 
             this.udAddress.Location = new System.Drawing.Point(89, 111);
@@ -735,6 +768,14 @@ namespace BelriLia
             this.udAddress.Size = new System.Drawing.Size(80, 20);
             this.udAddress.Value = new decimal(new int[] { 1, 0, 0, 0 });
             this.udAddress.ValueChanged += new System.EventHandler(this.udAddress_ValueChanged);
+            // 
+            // label20
+            // 
+            this.label20.Location = new System.Drawing.Point(14, 113);
+            this.label20.Name = "label20";
+            this.label20.Size = new System.Drawing.Size(66, 13);
+            this.label20.Text = "Address";
+            this.label20.TextAlign = System.Drawing.ContentAlignment.MiddleRight;
             // 
             // udIndex
             // 
@@ -746,12 +787,28 @@ namespace BelriLia
             this.udIndex.Value = new decimal(new int[] { 1, 0, 0, 0 });
             this.udIndex.ValueChanged += new System.EventHandler(this.udIndex_ValueChanged);
             // 
+            // label19
+            // 
+            this.label19.Location = new System.Drawing.Point(14, 87);
+            this.label19.Name = "label19";
+            this.label19.Size = new System.Drawing.Size(66, 13);
+            this.label19.Text = "Index";
+            this.label19.TextAlign = System.Drawing.ContentAlignment.MiddleRight;
+            // 
             // txtSerNo
             // 
             this.txtSerNo.Location = new System.Drawing.Point(89, 54);
             this.txtSerNo.Name = "txtSerNo";
             this.txtSerNo.Size = new System.Drawing.Size(80, 20);
             this.txtSerNo.TextChanged += new System.EventHandler(this.txtSerNo_TextChanged);
+            // 
+            // label18
+            // 
+            this.label18.Location = new System.Drawing.Point(14, 58);
+            this.label18.Name = "label18";
+            this.label18.Size = new System.Drawing.Size(66, 13);
+            this.label18.Text = "Ser No.";
+            this.label18.TextAlign = System.Drawing.ContentAlignment.MiddleRight;
             // 
             // chkAutoFill
             // 
@@ -769,6 +826,15 @@ namespace BelriLia
             this.lstLB_SensorList.Name = "lstLB_SensorList";
             this.lstLB_SensorList.Size = new System.Drawing.Size(190, 112);
             this.lstLB_SensorList.SelectedIndexChanged += new System.EventHandler(this.lstLB_SensorList_SelectedIndexChanged);
+            // 
+            // label1
+            // 
+            this.label1.AutoSize = true;
+            this.label1.Font = new System.Drawing.Font("Courier New", 10F);
+            this.label1.Location = new System.Drawing.Point(159, 56);
+            this.label1.Name = "label1";
+            this.label1.Size = new System.Drawing.Size(152, 17);
+            this.label1.Text = "Idx    Adr      SN";
             // 
             // btnLB_SensorList
             // 
@@ -832,10 +898,14 @@ namespace BelriLia
             this.tabIndexAddress.Controls.Add(this.lblLB_GetSerNo_Idx);
             this.tabIndexAddress.Controls.Add(this.btnLB_GetSerNo_Idx);
             this.tabIndexAddress.Controls.Add(this.lblLB_IsSensorConnected_Addr);
+            this.tabIndexAddress.Controls.Add(this.label14);
             this.tabIndexAddress.Controls.Add(this.udLB_IsSensorConnected_Addr);
+            this.tabIndexAddress.Controls.Add(this.label10);
             this.tabIndexAddress.Controls.Add(this.btnLB_IsSensorConnected_Addr);
             this.tabIndexAddress.Controls.Add(this.txtLB_IsSensorConnected_SN);
+            this.tabIndexAddress.Controls.Add(this.label12);
             this.tabIndexAddress.Controls.Add(this.lblLB_IsSensorConnected_SN);
+            this.tabIndexAddress.Controls.Add(this.label11);
             this.tabIndexAddress.Controls.Add(this.btnLB_IsSensorConnected_SN);
             this.tabIndexAddress.Controls.Add(this.lblLB_GetModelNumber_Addr);
             this.tabIndexAddress.Controls.Add(this.btnLB_GetModelNumber_Addr);
@@ -933,6 +1003,14 @@ namespace BelriLia
             this.lblLB_IsSensorConnected_Addr.Name = "lblLB_IsSensorConnected_Addr";
             this.lblLB_IsSensorConnected_Addr.Size = new System.Drawing.Size(92, 20);
             // 
+            // label14
+            // 
+            this.label14.AutoSize = true;
+            this.label14.Location = new System.Drawing.Point(626, 320);
+            this.label14.Name = "label14";
+            this.label14.Size = new System.Drawing.Size(44, 13);
+            this.label14.Text = "Yes/No";
+            // 
             // udLB_IsSensorConnected_Addr
             // 
             this.udLB_IsSensorConnected_Addr.Location = new System.Drawing.Point(505, 334);
@@ -941,6 +1019,14 @@ namespace BelriLia
             this.udLB_IsSensorConnected_Addr.Name = "udLB_IsSensorConnected_Addr";
             this.udLB_IsSensorConnected_Addr.Size = new System.Drawing.Size(92, 20);
             this.udLB_IsSensorConnected_Addr.Value = new decimal(new int[] { 1, 0, 0, 0 });
+            // 
+            // label10
+            // 
+            this.label10.AutoSize = true;
+            this.label10.Location = new System.Drawing.Point(531, 320);
+            this.label10.Name = "label10";
+            this.label10.Size = new System.Drawing.Size(45, 13);
+            this.label10.Text = "Address";
             // 
             // btnLB_IsSensorConnected_Addr
             // 
@@ -956,12 +1042,28 @@ namespace BelriLia
             this.txtLB_IsSensorConnected_SN.Name = "txtLB_IsSensorConnected_SN";
             this.txtLB_IsSensorConnected_SN.Size = new System.Drawing.Size(92, 20);
             // 
+            // label12
+            // 
+            this.label12.AutoSize = true;
+            this.label12.Location = new System.Drawing.Point(531, 276);
+            this.label12.Name = "label12";
+            this.label12.Size = new System.Drawing.Size(43, 13);
+            this.label12.Text = "Ser No.";
+            // 
             // lblLB_IsSensorConnected_SN
             // 
             this.lblLB_IsSensorConnected_SN.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
             this.lblLB_IsSensorConnected_SN.Location = new System.Drawing.Point(603, 292);
             this.lblLB_IsSensorConnected_SN.Name = "lblLB_IsSensorConnected_SN";
             this.lblLB_IsSensorConnected_SN.Size = new System.Drawing.Size(92, 20);
+            // 
+            // label11
+            // 
+            this.label11.AutoSize = true;
+            this.label11.Location = new System.Drawing.Point(626, 276);
+            this.label11.Name = "label11";
+            this.label11.Size = new System.Drawing.Size(44, 13);
+            this.label11.Text = "Yes/No";
             // 
             // btnLB_IsSensorConnected_SN
             // 
@@ -1306,28 +1408,38 @@ namespace BelriLia
             // tabInitCW
             // 
             this.tabInitCW.Controls.Add(this.lblBurstMin);
+            this.tabInitCW.Controls.Add(this.label81);
             this.tabInitCW.Controls.Add(this.chkBurstTrigExt);
             this.tabInitCW.Controls.Add(this.lblBurstAvg);
+            this.tabInitCW.Controls.Add(this.label80);
             this.tabInitCW.Controls.Add(this.udBurstTime);
+            this.tabInitCW.Controls.Add(this.label78);
             this.tabInitCW.Controls.Add(this.udBurstDelay);
+            this.tabInitCW.Controls.Add(this.label77);
             this.tabInitCW.Controls.Add(this.lblBurstPeak);
+            this.tabInitCW.Controls.Add(this.label79);
             this.tabInitCW.Controls.Add(this.button49);
             this.tabInitCW.Controls.Add(this.lblLB_GetAverages);
             this.tabInitCW.Controls.Add(this.lblLB_SetFrequency);
             this.tabInitCW.Controls.Add(this.ckPulsePF);
             this.tabInitCW.Controls.Add(this.ckCWPF);
             this.tabInitCW.Controls.Add(this.cboLB_SetMeasurementPowerUnits);
+            this.tabInitCW.Controls.Add(this.label2);
             this.tabInitCW.Controls.Add(this.lblLB_GetMeasurementPowerUnits);
             this.tabInitCW.Controls.Add(this.btnLB_GetMeasurementPowerUnits);
             this.tabInitCW.Controls.Add(this.lblLB_SetMeasurementPowerUnits);
             this.tabInitCW.Controls.Add(this.btnLB_SetMeasurementPowerUnits);
             this.tabInitCW.Controls.Add(this.txtLB_GetAverages);
+            this.tabInitCW.Controls.Add(this.label3);
             this.tabInitCW.Controls.Add(this.txtLB_SetAverages);
+            this.tabInitCW.Controls.Add(this.label4);
             this.tabInitCW.Controls.Add(this.btnLB_GetAverages);
             this.tabInitCW.Controls.Add(this.lblLB_SetAverages);
             this.tabInitCW.Controls.Add(this.btnLB_SetAverages);
             this.tabInitCW.Controls.Add(this.txtLB_GetFrequency);
+            this.tabInitCW.Controls.Add(this.label6);
             this.tabInitCW.Controls.Add(this.txtLB_SetFrequency);
+            this.tabInitCW.Controls.Add(this.label5);
             this.tabInitCW.Controls.Add(this.lblLB_GetFrequency);
             this.tabInitCW.Controls.Add(this.btnLB_GetFrequency);
             this.tabInitCW.Controls.Add(this.btnLB_SetFrequency);
@@ -1354,6 +1466,14 @@ namespace BelriLia
             this.lblBurstMin.Size = new System.Drawing.Size(83, 23);
             this.lblBurstMin.Text = "-";
             // 
+            // label81
+            // 
+            this.label81.AutoSize = true;
+            this.label81.Location = new System.Drawing.Point(751, 235);
+            this.label81.Name = "label81";
+            this.label81.Size = new System.Drawing.Size(54, 13);
+            this.label81.Text = "Min (dBm)";
+            // 
             // chkBurstTrigExt
             // 
             this.chkBurstTrigExt.AutoSize = true;
@@ -1370,6 +1490,14 @@ namespace BelriLia
             this.lblBurstAvg.Size = new System.Drawing.Size(83, 23);
             this.lblBurstAvg.Text = "-";
             // 
+            // label80
+            // 
+            this.label80.AutoSize = true;
+            this.label80.Location = new System.Drawing.Point(661, 235);
+            this.label80.Name = "label80";
+            this.label80.Size = new System.Drawing.Size(56, 13);
+            this.label80.Text = "Avg (dBm)";
+            // 
             // udBurstTime
             // 
             this.udBurstTime.Increment = new decimal(new int[] { 2, 0, 0, 0 });
@@ -1378,6 +1506,14 @@ namespace BelriLia
             this.udBurstTime.Name = "udBurstTime";
             this.udBurstTime.Size = new System.Drawing.Size(68, 20);
             this.udBurstTime.Value = new decimal(new int[] { 500, 0, 0, 0 });
+            // 
+            // label78
+            // 
+            this.label78.AutoSize = true;
+            this.label78.Location = new System.Drawing.Point(635, 189);
+            this.label78.Name = "label78";
+            this.label78.Size = new System.Drawing.Size(62, 13);
+            this.label78.Text = "Time (usec)";
             // 
             // udBurstDelay
             // 
@@ -1388,6 +1524,14 @@ namespace BelriLia
             this.udBurstDelay.Size = new System.Drawing.Size(68, 20);
             this.udBurstDelay.Value = new decimal(new int[] { 500, 0, 0, 0 });
             // 
+            // label77
+            // 
+            this.label77.AutoSize = true;
+            this.label77.Location = new System.Drawing.Point(556, 189);
+            this.label77.Name = "label77";
+            this.label77.Size = new System.Drawing.Size(66, 13);
+            this.label77.Text = "Delay (usec)";
+            // 
             // lblBurstPeak
             // 
             this.lblBurstPeak.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
@@ -1395,6 +1539,14 @@ namespace BelriLia
             this.lblBurstPeak.Name = "lblBurstPeak";
             this.lblBurstPeak.Size = new System.Drawing.Size(83, 23);
             this.lblBurstPeak.Text = "-";
+            // 
+            // label79
+            // 
+            this.label79.AutoSize = true;
+            this.label79.Location = new System.Drawing.Point(569, 235);
+            this.label79.Name = "label79";
+            this.label79.Size = new System.Drawing.Size(62, 13);
+            this.label79.Text = "Peak (dBm)";
             // 
             // button49
             // 
@@ -1443,6 +1595,14 @@ namespace BelriLia
             this.cboLB_SetMeasurementPowerUnits.Name = "cboLB_SetMeasurementPowerUnits";
             this.cboLB_SetMeasurementPowerUnits.Size = new System.Drawing.Size(151, 21);
             // 
+            // label2
+            // 
+            this.label2.AutoSize = true;
+            this.label2.Location = new System.Drawing.Point(190, 174);
+            this.label2.Name = "label2";
+            this.label2.Size = new System.Drawing.Size(64, 13);
+            this.label2.Text = "Power Units";
+            // 
             // lblLB_GetMeasurementPowerUnits
             // 
             this.lblLB_GetMeasurementPowerUnits.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
@@ -1481,11 +1641,27 @@ namespace BelriLia
             this.txtLB_GetAverages.Name = "txtLB_GetAverages";
             this.txtLB_GetAverages.Size = new System.Drawing.Size(151, 20);
             // 
+            // label3
+            // 
+            this.label3.AutoSize = true;
+            this.label3.Location = new System.Drawing.Point(202, 290);
+            this.label3.Name = "label3";
+            this.label3.Size = new System.Drawing.Size(52, 13);
+            this.label3.Text = "Averages";
+            // 
             // txtLB_SetAverages
             // 
             this.txtLB_SetAverages.Location = new System.Drawing.Point(153, 267);
             this.txtLB_SetAverages.Name = "txtLB_SetAverages";
             this.txtLB_SetAverages.Size = new System.Drawing.Size(151, 20);
+            // 
+            // label4
+            // 
+            this.label4.AutoSize = true;
+            this.label4.Location = new System.Drawing.Point(202, 251);
+            this.label4.Name = "label4";
+            this.label4.Size = new System.Drawing.Size(52, 13);
+            this.label4.Text = "Averages";
             // 
             // btnLB_GetAverages
             // 
@@ -1517,11 +1693,27 @@ namespace BelriLia
             this.txtLB_GetFrequency.Name = "txtLB_GetFrequency";
             this.txtLB_GetFrequency.Size = new System.Drawing.Size(151, 20);
             // 
+            // label6
+            // 
+            this.label6.AutoSize = true;
+            this.label6.Location = new System.Drawing.Point(188, 137);
+            this.label6.Name = "label6";
+            this.label6.Size = new System.Drawing.Size(79, 13);
+            this.label6.Text = "Frequency (Hz)";
+            // 
             // txtLB_SetFrequency
             // 
             this.txtLB_SetFrequency.Location = new System.Drawing.Point(153, 113);
             this.txtLB_SetFrequency.Name = "txtLB_SetFrequency";
             this.txtLB_SetFrequency.Size = new System.Drawing.Size(151, 20);
+            // 
+            // label5
+            // 
+            this.label5.AutoSize = true;
+            this.label5.Location = new System.Drawing.Point(188, 94);
+            this.label5.Name = "label5";
+            this.label5.Size = new System.Drawing.Size(79, 13);
+            this.label5.Text = "Frequency (Hz)";
             // 
             // lblLB_GetFrequency
             // 
@@ -2501,11 +2693,13 @@ namespace BelriLia
             this.tabRecorderOut.Controls.Add(this.btnGetRecorderOutEnabled);
             this.tabRecorderOut.Controls.Add(this.btnSetRecorderOutEnabled);
             this.tabRecorderOut.Controls.Add(this.udSetRecorderOutSetup_One);
+            this.tabRecorderOut.Controls.Add(this.label8);
             this.tabRecorderOut.Controls.Add(this.btnGetRecorderOutSetup);
             this.tabRecorderOut.Controls.Add(this.lblGetRecorderOutSetup);
             this.tabRecorderOut.Controls.Add(this.btnSetRecorderOutSetup);
             this.tabRecorderOut.Controls.Add(this.lblSetRecorderOutSetup);
             this.tabRecorderOut.Controls.Add(this.udSetRecorderOutSetup_Zero);
+            this.tabRecorderOut.Controls.Add(this.label7);
             this.tabRecorderOut.Name = "tabRecorderOut";
             this.tabRecorderOut.Text = "Recorder Out";
             // 
@@ -2558,6 +2752,14 @@ namespace BelriLia
             this.udSetRecorderOutSetup_One.Name = "udSetRecorderOutSetup_One";
             this.udSetRecorderOutSetup_One.Size = new System.Drawing.Size(79, 20);
             // 
+            // label8
+            // 
+            this.label8.AutoSize = true;
+            this.label8.Location = new System.Drawing.Point(248, 6);
+            this.label8.Name = "label8";
+            this.label8.Size = new System.Drawing.Size(61, 13);
+            this.label8.Text = "1.0 V Level";
+            // 
             // btnGetRecorderOutSetup
             // 
             this.btnGetRecorderOutSetup.Location = new System.Drawing.Point(6, 50);
@@ -2597,6 +2799,14 @@ namespace BelriLia
             this.udSetRecorderOutSetup_Zero.Minimum = new decimal(new int[] { 200, 0, 0, -2147483648 });
             this.udSetRecorderOutSetup_Zero.Name = "udSetRecorderOutSetup_Zero";
             this.udSetRecorderOutSetup_Zero.Size = new System.Drawing.Size(79, 20);
+            // 
+            // label7
+            // 
+            this.label7.AutoSize = true;
+            this.label7.Location = new System.Drawing.Point(160, 6);
+            this.label7.Name = "label7";
+            this.label7.Size = new System.Drawing.Size(63, 13);
+            this.label7.Text = "O.0 V Level";
             // 
             // tmrLB_MeasureCW
             // 
@@ -2697,7 +2907,7 @@ namespace BelriLia
             // 
             // btnPP_GetTraceLength
             // 
-            this.btnPP_GetTraceLength.Location = new System.Drawing.Point(400, 6);
+            this.btnPP_GetTraceLength.Location = new System.Drawing.Point(445, 6);
             this.btnPP_GetTraceLength.Name = "btnPP_GetTraceLength";
             this.btnPP_GetTraceLength.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetTraceLength.Text = "PP_GetTraceLength";
@@ -2706,7 +2916,7 @@ namespace BelriLia
             // lblPP_GetTraceLength
             // 
             this.lblPP_GetTraceLength.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTraceLength.Location = new System.Drawing.Point(547, 7);
+            this.lblPP_GetTraceLength.Location = new System.Drawing.Point(592, 7);
             this.lblPP_GetTraceLength.Name = "lblPP_GetTraceLength";
             this.lblPP_GetTraceLength.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2734,7 +2944,7 @@ namespace BelriLia
             // 
             // btnGetSweepTime
             // 
-            this.btnGetSweepTime.Location = new System.Drawing.Point(400, 41);
+            this.btnGetSweepTime.Location = new System.Drawing.Point(445, 41);
             this.btnGetSweepTime.Name = "btnGetSweepTime";
             this.btnGetSweepTime.Size = new System.Drawing.Size(141, 23);
             this.btnGetSweepTime.Text = "PP_GetSweepTime";
@@ -2743,7 +2953,7 @@ namespace BelriLia
             // lblGetSweepTime
             // 
             this.lblGetSweepTime.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblGetSweepTime.Location = new System.Drawing.Point(547, 42);
+            this.lblGetSweepTime.Location = new System.Drawing.Point(592, 42);
             this.lblGetSweepTime.Name = "lblGetSweepTime";
             this.lblGetSweepTime.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2771,7 +2981,7 @@ namespace BelriLia
             // 
             // btnPP_GetSweepDelay
             // 
-            this.btnPP_GetSweepDelay.Location = new System.Drawing.Point(400, 72);
+            this.btnPP_GetSweepDelay.Location = new System.Drawing.Point(445, 72);
             this.btnPP_GetSweepDelay.Name = "btnPP_GetSweepDelay";
             this.btnPP_GetSweepDelay.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetSweepDelay.Text = "PP_GetSweepDelay";
@@ -2780,7 +2990,7 @@ namespace BelriLia
             // lblPP_GetSweepDelay
             // 
             this.lblPP_GetSweepDelay.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetSweepDelay.Location = new System.Drawing.Point(547, 73);
+            this.lblPP_GetSweepDelay.Location = new System.Drawing.Point(592, 73);
             this.lblPP_GetSweepDelay.Name = "lblPP_GetSweepDelay";
             this.lblPP_GetSweepDelay.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2808,7 +3018,7 @@ namespace BelriLia
             // 
             // btnGetSweepDelayMode
             // 
-            this.btnGetSweepDelayMode.Location = new System.Drawing.Point(400, 103);
+            this.btnGetSweepDelayMode.Location = new System.Drawing.Point(445, 103);
             this.btnGetSweepDelayMode.Name = "btnGetSweepDelayMode";
             this.btnGetSweepDelayMode.Size = new System.Drawing.Size(141, 23);
             this.btnGetSweepDelayMode.Text = "PP_GetSweepDelayMode";
@@ -2817,7 +3027,7 @@ namespace BelriLia
             // lblGetSweepDelayMode
             // 
             this.lblGetSweepDelayMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblGetSweepDelayMode.Location = new System.Drawing.Point(547, 104);
+            this.lblGetSweepDelayMode.Location = new System.Drawing.Point(592, 104);
             this.lblGetSweepDelayMode.Name = "lblGetSweepDelayMode";
             this.lblGetSweepDelayMode.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2847,7 +3057,7 @@ namespace BelriLia
             // 
             // btnPP_GetTraceAvgs
             // 
-            this.btnPP_GetTraceAvgs.Location = new System.Drawing.Point(400, 134);
+            this.btnPP_GetTraceAvgs.Location = new System.Drawing.Point(445, 134);
             this.btnPP_GetTraceAvgs.Name = "btnPP_GetTraceAvgs";
             this.btnPP_GetTraceAvgs.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetTraceAvgs.Text = "PP_GetTraceAvgs";
@@ -2856,7 +3066,7 @@ namespace BelriLia
             // lblPP_GetTraceAvgs
             // 
             this.lblPP_GetTraceAvgs.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTraceAvgs.Location = new System.Drawing.Point(547, 135);
+            this.lblPP_GetTraceAvgs.Location = new System.Drawing.Point(592, 135);
             this.lblPP_GetTraceAvgs.Name = "lblPP_GetTraceAvgs";
             this.lblPP_GetTraceAvgs.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2873,18 +3083,18 @@ namespace BelriLia
             this.cboPP_SetAvgMode.Items.AddRange(new object[] { "AVG_OFF", "AVG_LINEAR", "AVG_EXPONENTIAL" });
             this.cboPP_SetAvgMode.Location = new System.Drawing.Point(153, 166);
             this.cboPP_SetAvgMode.Name = "cboPP_SetAvgMode";
-            this.cboPP_SetAvgMode.Size = new System.Drawing.Size(100, 21);
+            this.cboPP_SetAvgMode.Size = new System.Drawing.Size(160, 21);
             // 
             // lblPP_SetAvgMode
             // 
             this.lblPP_SetAvgMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_SetAvgMode.Location = new System.Drawing.Point(259, 166);
+            this.lblPP_SetAvgMode.Location = new System.Drawing.Point(319, 166);
             this.lblPP_SetAvgMode.Name = "lblPP_SetAvgMode";
             this.lblPP_SetAvgMode.Size = new System.Drawing.Size(120, 20);
             // 
             // btnPP_GetAvgMode
             // 
-            this.btnPP_GetAvgMode.Location = new System.Drawing.Point(400, 165);
+            this.btnPP_GetAvgMode.Location = new System.Drawing.Point(445, 165);
             this.btnPP_GetAvgMode.Name = "btnPP_GetAvgMode";
             this.btnPP_GetAvgMode.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetAvgMode.Text = "PP_GetAvgMode";
@@ -2893,7 +3103,7 @@ namespace BelriLia
             // lblPP_GetAvgMode
             // 
             this.lblPP_GetAvgMode.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetAvgMode.Location = new System.Drawing.Point(547, 166);
+            this.lblPP_GetAvgMode.Location = new System.Drawing.Point(592, 166);
             this.lblPP_GetAvgMode.Name = "lblPP_GetAvgMode";
             this.lblPP_GetAvgMode.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2925,7 +3135,7 @@ namespace BelriLia
             // 
             // btnPP_GetTriggerLevel
             // 
-            this.btnPP_GetTriggerLevel.Location = new System.Drawing.Point(400, 196);
+            this.btnPP_GetTriggerLevel.Location = new System.Drawing.Point(445, 196);
             this.btnPP_GetTriggerLevel.Name = "btnPP_GetTriggerLevel";
             this.btnPP_GetTriggerLevel.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetTriggerLevel.Text = "PP_GetTriggerLevel";
@@ -2934,7 +3144,7 @@ namespace BelriLia
             // lblPP_GetTriggerLevel
             // 
             this.lblPP_GetTriggerLevel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTriggerLevel.Location = new System.Drawing.Point(547, 197);
+            this.lblPP_GetTriggerLevel.Location = new System.Drawing.Point(592, 197);
             this.lblPP_GetTriggerLevel.Name = "lblPP_GetTriggerLevel";
             this.lblPP_GetTriggerLevel.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2951,18 +3161,18 @@ namespace BelriLia
             this.cboPP_SetTriggerSoure.Items.AddRange(new object[] { "INT_AUTO_LEVEL", "INT_LEVEL", "EXT_TTL" });
             this.cboPP_SetTriggerSoure.Location = new System.Drawing.Point(153, 228);
             this.cboPP_SetTriggerSoure.Name = "cboPP_SetTriggerSoure";
-            this.cboPP_SetTriggerSoure.Size = new System.Drawing.Size(100, 21);
+            this.cboPP_SetTriggerSoure.Size = new System.Drawing.Size(160, 21);
             // 
             // lblPP_SetTriggerSoure
             // 
             this.lblPP_SetTriggerSoure.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_SetTriggerSoure.Location = new System.Drawing.Point(259, 228);
+            this.lblPP_SetTriggerSoure.Location = new System.Drawing.Point(319, 228);
             this.lblPP_SetTriggerSoure.Name = "lblPP_SetTriggerSoure";
             this.lblPP_SetTriggerSoure.Size = new System.Drawing.Size(120, 20);
             // 
             // bntPP_GetTriggerSoure
             // 
-            this.bntPP_GetTriggerSoure.Location = new System.Drawing.Point(400, 227);
+            this.bntPP_GetTriggerSoure.Location = new System.Drawing.Point(445, 227);
             this.bntPP_GetTriggerSoure.Name = "bntPP_GetTriggerSoure";
             this.bntPP_GetTriggerSoure.Size = new System.Drawing.Size(141, 23);
             this.bntPP_GetTriggerSoure.Text = "PP_GetTriggerSource";
@@ -2971,7 +3181,7 @@ namespace BelriLia
             // lblPP_GetTriggerSoure
             // 
             this.lblPP_GetTriggerSoure.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTriggerSoure.Location = new System.Drawing.Point(547, 228);
+            this.lblPP_GetTriggerSoure.Location = new System.Drawing.Point(592, 228);
             this.lblPP_GetTriggerSoure.Name = "lblPP_GetTriggerSoure";
             this.lblPP_GetTriggerSoure.Size = new System.Drawing.Size(200, 20);
             // 
@@ -2999,7 +3209,7 @@ namespace BelriLia
             // 
             // btnPP_GetFilter
             // 
-            this.btnPP_GetFilter.Location = new System.Drawing.Point(400, 258);
+            this.btnPP_GetFilter.Location = new System.Drawing.Point(445, 258);
             this.btnPP_GetFilter.Name = "btnPP_GetFilter";
             this.btnPP_GetFilter.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetFilter.Text = "PP_GetFilter";
@@ -3008,7 +3218,7 @@ namespace BelriLia
             // lblPP_GetFilter
             // 
             this.lblPP_GetFilter.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetFilter.Location = new System.Drawing.Point(547, 259);
+            this.lblPP_GetFilter.Location = new System.Drawing.Point(592, 259);
             this.lblPP_GetFilter.Name = "lblPP_GetFilter";
             this.lblPP_GetFilter.Size = new System.Drawing.Size(200, 20);
             // 
@@ -3036,7 +3246,7 @@ namespace BelriLia
             // 
             // btnPP_GetPoles
             // 
-            this.btnPP_GetPoles.Location = new System.Drawing.Point(400, 289);
+            this.btnPP_GetPoles.Location = new System.Drawing.Point(445, 289);
             this.btnPP_GetPoles.Name = "btnPP_GetPoles";
             this.btnPP_GetPoles.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetPoles.Text = "PP_GetPoles";
@@ -3045,7 +3255,7 @@ namespace BelriLia
             // lblPP_GetPoles
             // 
             this.lblPP_GetPoles.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetPoles.Location = new System.Drawing.Point(547, 290);
+            this.lblPP_GetPoles.Location = new System.Drawing.Point(592, 290);
             this.lblPP_GetPoles.Name = "lblPP_GetPoles";
             this.lblPP_GetPoles.Size = new System.Drawing.Size(200, 20);
             // 
@@ -3062,18 +3272,18 @@ namespace BelriLia
             this.cboPP_SetTriggerOut.Items.AddRange(new object[] { "TRG_OUT_DISABLED", "TRG_OUT_ON_TRIGGER", "TRG_OUT_DURING_SWEEP" });
             this.cboPP_SetTriggerOut.Location = new System.Drawing.Point(153, 321);
             this.cboPP_SetTriggerOut.Name = "cboPP_SetTriggerOut";
-            this.cboPP_SetTriggerOut.Size = new System.Drawing.Size(100, 21);
+            this.cboPP_SetTriggerOut.Size = new System.Drawing.Size(160, 21);
             // 
             // lblPP_SetTriggerOut
             // 
             this.lblPP_SetTriggerOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_SetTriggerOut.Location = new System.Drawing.Point(259, 321);
+            this.lblPP_SetTriggerOut.Location = new System.Drawing.Point(319, 321);
             this.lblPP_SetTriggerOut.Name = "lblPP_SetTriggerOut";
             this.lblPP_SetTriggerOut.Size = new System.Drawing.Size(120, 20);
             // 
             // btnPP_GetTriggerOut
             // 
-            this.btnPP_GetTriggerOut.Location = new System.Drawing.Point(400, 320);
+            this.btnPP_GetTriggerOut.Location = new System.Drawing.Point(445, 320);
             this.btnPP_GetTriggerOut.Name = "btnPP_GetTriggerOut";
             this.btnPP_GetTriggerOut.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetTriggerOut.Text = "PP_GetTriggerOut";
@@ -3082,7 +3292,7 @@ namespace BelriLia
             // lblPP_GetTriggerOut
             // 
             this.lblPP_GetTriggerOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTriggerOut.Location = new System.Drawing.Point(547, 321);
+            this.lblPP_GetTriggerOut.Location = new System.Drawing.Point(592, 321);
             this.lblPP_GetTriggerOut.Name = "lblPP_GetTriggerOut";
             this.lblPP_GetTriggerOut.Size = new System.Drawing.Size(200, 20);
             // 
@@ -3111,7 +3321,7 @@ namespace BelriLia
             // 
             // btnPP_GetTimeOut
             // 
-            this.btnPP_GetTimeOut.Location = new System.Drawing.Point(400, 351);
+            this.btnPP_GetTimeOut.Location = new System.Drawing.Point(445, 351);
             this.btnPP_GetTimeOut.Name = "btnPP_GetTimeOut";
             this.btnPP_GetTimeOut.Size = new System.Drawing.Size(141, 23);
             this.btnPP_GetTimeOut.Text = "PP_GetTimeOut";
@@ -3120,7 +3330,7 @@ namespace BelriLia
             // lblPP_GetTimeOut
             // 
             this.lblPP_GetTimeOut.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D;
-            this.lblPP_GetTimeOut.Location = new System.Drawing.Point(547, 352);
+            this.lblPP_GetTimeOut.Location = new System.Drawing.Point(592, 352);
             this.lblPP_GetTimeOut.Name = "lblPP_GetTimeOut";
             this.lblPP_GetTimeOut.Size = new System.Drawing.Size(200, 20);
             // 
@@ -4115,6 +4325,7 @@ namespace BelriLia
             this.Controls.Add(this.grpCurrentDevice);
             this.Controls.Add(this.chkAutoFill);
             this.Controls.Add(this.lstLB_SensorList);
+            this.Controls.Add(this.label1);
             this.Controls.Add(this.btnLB_SensorList);
             this.Controls.Add(this.lblLB_SensorCount);
             this.Controls.Add(this.btnLB_SensorCount);

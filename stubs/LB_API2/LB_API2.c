@@ -1,4 +1,4 @@
-/* Stand-in for the sensor driver LB_API2.dll and its sensors (see /work/shared/STAND-IN.md).
+/* Stand-in for the sensor driver LB_API2.dll and its sensors, compiled by the build into libLB_API2.so.
  * It simulates two connected USB power sensors; each sees one pulsed source (a pulse train).
  *
  *   index address serial model   options (filter trigger recorder cal&wty bestmatch, connector)
