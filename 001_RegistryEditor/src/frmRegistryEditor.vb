@@ -42,7 +42,7 @@ Public Class frmRegistryEditor
 
     Private Sub GetRegistryValues()
 
-        txtDefaultPath.Text = My.Computer.Registry.GetValue(pathKeyName, "", defaultPath)
+        txtDefaultPath.Text = If(My.Computer.Registry.GetValue(pathKeyName, "", defaultPath), defaultPath)
         Dim str As String = My.Computer.Registry.GetValue(socketNumberKeyName, "", defaultSocketString)
         Dim val As Integer = CInt(str)
         ' Same bounds as udSocketNumber's Minimum and Maximum; anything outside them falls back to
@@ -52,7 +52,7 @@ Public Class frmRegistryEditor
         Else
             udSocketNumber.Value = CDec(defaultSocketString)
         End If
-        str = My.Computer.Registry.GetValue(startServerKeyName, "", trueValue_Reg)
+        str = If(My.Computer.Registry.GetValue(startServerKeyName, "", trueValue_Reg), trueValue_Reg)
         val = CInt(str)
         If InRangeInclusive(0, 1, val) Then
             cboStartServer.SelectedIndex = val
