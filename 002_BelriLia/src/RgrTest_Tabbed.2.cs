@@ -59,11 +59,12 @@ namespace BelriLia
 
                 // The native call fills up to s descriptors starting at the first element, so the
                 // array must hold at least s entries. The s > 0 check keeps sensDesc[0] in range.
-                // A result below 1 is an error code and is shown in the list as such.
+                // A result below 1 is an error code and is shown in the list as such; otherwise
+                // it is the number of descriptors filled, which may be fewer than s.
                 listed = LB_API2_Declarations.LB_SensorList(ref sensDesc[0], s);
                 if (listed >= 1)
                 {
-                    for (cntr = 0; cntr < s; cntr++)
+                    for (cntr = 0; cntr < listed; cntr++)
                     {
                         // Index and address are right-aligned to three columns, e.g. index 1,
                         // address 5 gives "  1      5    " followed by the serial.

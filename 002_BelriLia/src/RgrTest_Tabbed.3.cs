@@ -38,7 +38,7 @@ namespace BelriLia
 			catch (Exception)
 			{
 				// call error result
-				txtLB_SetAverages.Text = MSG_FAILED;
+				lblLB_SetAverages.Text = MSG_FAILED;
 			}
 		}
 
@@ -851,7 +851,7 @@ namespace BelriLia
 			}
 
 			// compare
-			if((chk_units == units) && (chk_pulse == pulse) && (chk_peak == peak) && (chk_dcRef == dcRef))
+			if((chk_units == units) && (chk_pulse == pulse) && (chk_peak == peak) && (chk_avg == avg) && (chk_dcRef == dcRef))
 			{
 				if(chk_units == units)
 					lblLB_SetPulseReference.Text = MSG_SUCCESS;

@@ -335,16 +335,18 @@ namespace BelriLia
 
                 // Use current analysis trace to define pulses
                 resultLen = LB_API2_Declarations.LB_SetPulseCriteria(addr, pkCrit);
-                // Here only negative results count as errors, unlike the set handlers, which treat
-                // anything below 1 as failure. A failure at this step is overwritten by the
-                // threshold step's label below.
-                if (resultLen < 0) // everything < 0 is an error. 
+                // As in the set handlers, anything below 1 is a failure. A failure at this step
+                // ends the handler, so the threshold step's label cannot hide it.
+                if (resultLen < 1) // everything < 1 is an error. 
+                {
                     lblPP_CurrTrace2AnalysisTrace_Mrks.Text = MSG_FAILED;
+                    return;
+                }
 
 
                 // Calculate peaks of interest
                 resultLen = LB_API2_Declarations.PP_SetMeasurementThreshold(addr, measThresh);
-                if (resultLen < 0) // everything < 0 is an error. 
+                if (resultLen < 1) // everything < 1 is an error. 
                     lblPP_CurrTrace2AnalysisTrace_Mrks.Text = MSG_FAILED;
 
                 else // Success
@@ -827,12 +829,10 @@ namespace BelriLia
 
             int addr = currAddr;
             int mkr = currMarkerIdx;
-            // The return code is ignored, so on failure the label shows whatever pow holds, here
-            // 0.0 dBm.
             int ret = LB_API2_Declarations.PP_GetMarkerAmp(addr, mkr, ref pow);
 
-            lblGetMarkerAmp.Text = pow.ToString("##0.0## dBm");
-            tt.SetToolTip(lblGetMarkerAmp, "Amp = " + pow.ToString("##0.0## dBm"));
+            lblGetMarkerAmp.Text = ret < 1 ? MSG_FAILED : pow.ToString("##0.0## dBm");
+            tt.SetToolTip(lblGetMarkerAmp, "Amp = " + lblGetMarkerAmp.Text);
         }
 
         #endregion
@@ -845,12 +845,11 @@ namespace BelriLia
 
             int addr = currAddr;
             int mkr = currMarkerIdx;
-            // The return code is ignored here as well, and the delta is labelled in dBm like an
-            // absolute amplitude.
+            // The delta is labelled in dBm like an absolute amplitude.
             int ret = LB_API2_Declarations.PP_GetMarkerDeltaAmp(addr, mkr, ref pow);
 
-            lblGetMarkerDeltaAmp.Text = pow.ToString("##0.0## dBm");
-            tt.SetToolTip(lblGetMarkerDeltaAmp, "Amp = " + pow.ToString("##0.0## dBm"));
+            lblGetMarkerDeltaAmp.Text = ret < 1 ? MSG_FAILED : pow.ToString("##0.0## dBm");
+            tt.SetToolTip(lblGetMarkerDeltaAmp, "Amp = " + lblGetMarkerDeltaAmp.Text);
         }
 
         #endregion

@@ -513,7 +513,7 @@ namespace BelriLia
             inMeasurement = true;
 
             // One call fills all twelve outputs. avgcnt is the number of averages taken by the
-            // driver. The call's result is not used to filter what is displayed or logged.
+            // driver. When the call fails, MSG_FAILED is shown and logged in place of the readings.
             rslt = LB_API2_Declarations.LB_DiagCW(addr, avgcnt,
                              ref LED1Temp, ref LED2Temp, ref PD1Temp, ref PD2Temp,
                              ref LED1Amp, ref LED1PW, ref PD1Amp, ref PD2Amp,
@@ -526,6 +526,7 @@ namespace BelriLia
                    LED2Amp.ToString("##0.000") + "   " + LED2PW.ToString("##0.000") + "   " +
                    PD1Amp.ToString("####0") + "   " + PD2Amp.ToString("####0") + "   " +
                    LED1TimeW.ToString("####0") + "   " + LED2TimeW.ToString("####0");
+            if (rslt < 1) info = MSG_FAILED;
 
             if (chkLog2File.Checked) //Logging is checked
             {
@@ -713,9 +714,13 @@ namespace BelriLia
             double[] rf2_data_buf = new double[126];
             StringBuilder rawbuff = new StringBuilder("");
 
-            // The result is not checked. On failure the zero-filled buffers are still listed and
-            // copied.
+            // On failure the list shows MSG_FAILED, and nothing is listed or copied.
             rslt = LB_API2_Declarations.LB_DiagGetRawBuff(addr, rf1_info_buf, rf1_data_buf, rf2_info_buf, rf2_data_buf);
+            if (rslt < 1)
+            {
+                listBox1.Items.Add(MSG_FAILED);
+                return;
+            }
             rawbuff.Append(rf1_info_buf[0].ToString("#####0") + "\n");
             rawbuff.Append(rf1_info_buf[1].ToString("#####0") + "\n");
             for (i = 0; i < 126; i++)

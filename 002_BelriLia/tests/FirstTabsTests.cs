@@ -168,7 +168,7 @@ public class FirstTabsTests
         using var f = Open(0);
         var before = Do(f, "LB_GetAverages", "txtLB_GetAverages");
         Set(f, "txtLB_SetAverages", "abc");
-        Assert.Equal("Failed", Do(f, "LB_SetAverages", "txtLB_SetAverages"));
+        Assert.Equal(("Failed", "abc"), (Do(f, "LB_SetAverages"), Text(f, "txtLB_SetAverages")));
         Assert.Equal(before, Do(f, "LB_GetAverages", "txtLB_GetAverages"));
         Set(f, "txtLB_SetFrequency", "abc");
         Assert.Equal("Failed", Do(f, "LB_SetFrequency"));

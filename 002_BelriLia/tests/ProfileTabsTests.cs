@@ -138,6 +138,10 @@ public class ProfileTabsTests : IDisposable
     {
         using var f = Open();
         Prepare(f);
+        f.Ctl<NumericUpDown>("udPP_GetPeaks_Idx_PkCrit_Mkrs").Value = 0; // pulse criteria refused, threshold taken
+        Click(f, "btnPP_CurrTrace2AnalysisTrace_Mrks");
+        Assert.Equal("Failed", Text(f, "lblPP_CurrTrace2AnalysisTrace_Mrks"));
+        f.Ctl<NumericUpDown>("udPP_GetPeaks_Idx_PkCrit_Mkrs").Value = 3;
         Click(f, "btnPP_CurrTrace2AnalysisTrace_Mrks");
         Assert.Equal("Success", Text(f, "lblPP_CurrTrace2AnalysisTrace_Mrks"));
         Click(f, "btnPP_GetAnalysisTraceLength");
