@@ -138,7 +138,7 @@ public class ProfileTabsTests : IDisposable
     {
         using var f = Open();
         Prepare(f);
-        f.Ctl<NumericUpDown>("udPP_GetPeaks_Idx_PkCrit_Mkrs").Value = 0; // pulse criteria refused, threshold taken
+        f.Ctl<NumericUpDown>("udPP_GetPeaks_Idx_PkCrit_Mkrs").Value = 0; // a pulse criteria the driver refuses
         Click(f, "btnPP_CurrTrace2AnalysisTrace_Mrks");
         Assert.Equal("Failed", Text(f, "lblPP_CurrTrace2AnalysisTrace_Mrks"));
         f.Ctl<NumericUpDown>("udPP_GetPeaks_Idx_PkCrit_Mkrs").Value = 3;
