@@ -158,7 +158,7 @@ namespace BelriLia
         }
 
 
-        private void button49_Click(object sender, System.EventArgs e)
+        private void btnLB_MeasureBurst_DBM_Click(object sender, System.EventArgs e)
         {
             int addr = currAddr;
             int err;
@@ -333,7 +333,7 @@ namespace BelriLia
             this.label77 = new System.Windows.Forms.Label();
             this.lblBurstPeak = new System.Windows.Forms.Label();
             this.label79 = new System.Windows.Forms.Label();
-            this.button49 = new System.Windows.Forms.Button();
+            this.btnLB_MeasureBurst_DBM = new System.Windows.Forms.Button();
             this.lblLB_GetAverages = new System.Windows.Forms.Label();
             this.lblLB_SetFrequency = new System.Windows.Forms.Label();
             this.ckPulsePF = new System.Windows.Forms.CheckBox();
@@ -605,7 +605,7 @@ namespace BelriLia
             this.lblSetGetMarkerPosition = new System.Windows.Forms.Label();
             this.btnGetMarkerPosition = new System.Windows.Forms.Button();
             this.lblGetMarkerPosition = new System.Windows.Forms.Label();
-            this.button2 = new System.Windows.Forms.Button();
+            this.btnPP_GetMarkerPositionTime = new System.Windows.Forms.Button();
             this.lblGetMarkerTime = new System.Windows.Forms.Label();
             this.btnGetMarkerAmp = new System.Windows.Forms.Button();
             this.lblGetMarkerAmp = new System.Windows.Forms.Label();
@@ -651,7 +651,7 @@ namespace BelriLia
             this.rbAppend = new System.Windows.Forms.RadioButton();
             this.lstDiagRslt = new System.Windows.Forms.ListBox();
             this.btnClrDiagList = new System.Windows.Forms.Button();
-            this.button1 = new System.Windows.Forms.Button();
+            this.btnLB_DiagStoreCoeff = new System.Windows.Forms.Button();
             this.cmdDiagSweep = new System.Windows.Forms.Button();
             this.lblDiagSweepPass = new System.Windows.Forms.Label();
             this.lblDiagSweepFail = new System.Windows.Forms.Label();
@@ -659,9 +659,9 @@ namespace BelriLia
             this.rbDiagSgl = new System.Windows.Forms.RadioButton();
             this.rbDiagCont = new System.Windows.Forms.RadioButton();
             this.udDiagSweepInterval = new System.Windows.Forms.NumericUpDown();
-            this.button48 = new System.Windows.Forms.Button();
-            this.button47 = new System.Windows.Forms.Button();
-            this.listBox1 = new System.Windows.Forms.ListBox();
+            this.btnLB_DiagGetRawBuff = new System.Windows.Forms.Button();
+            this.btnClearRawBuff = new System.Windows.Forms.Button();
+            this.lstRawBuff = new System.Windows.Forms.ListBox();
             this.grpCurrentDevice.SuspendLayout();
             ((System.ComponentModel.ISupportInitialize)(this.udAddress)).BeginInit();
             ((System.ComponentModel.ISupportInitialize)(this.udIndex)).BeginInit();
@@ -868,7 +868,7 @@ namespace BelriLia
             this.btnCloseAll.Name = "btnCloseAll";
             this.btnCloseAll.Size = new System.Drawing.Size(75, 23);
             this.btnCloseAll.Text = "Close";
-            this.btnCloseAll.Click += new System.EventHandler(this.button1_Click);
+            this.btnCloseAll.Click += new System.EventHandler(this.btnCloseAll_Click);
             // 
             // tabMain
             // 
@@ -1418,7 +1418,7 @@ namespace BelriLia
             this.tabInitCW.Controls.Add(this.label77);
             this.tabInitCW.Controls.Add(this.lblBurstPeak);
             this.tabInitCW.Controls.Add(this.label79);
-            this.tabInitCW.Controls.Add(this.button49);
+            this.tabInitCW.Controls.Add(this.btnLB_MeasureBurst_DBM);
             this.tabInitCW.Controls.Add(this.lblLB_GetAverages);
             this.tabInitCW.Controls.Add(this.lblLB_SetFrequency);
             this.tabInitCW.Controls.Add(this.ckPulsePF);
@@ -1548,13 +1548,13 @@ namespace BelriLia
             this.label79.Size = new System.Drawing.Size(62, 13);
             this.label79.Text = "Peak (dBm)";
             // 
-            // button49
+            // btnLB_MeasureBurst_DBM
             // 
-            this.button49.Location = new System.Drawing.Point(410, 206);
-            this.button49.Name = "button49";
-            this.button49.Size = new System.Drawing.Size(141, 23);
-            this.button49.Text = "LB_MeasureBurst_DBM( )";
-            this.button49.Click += new System.EventHandler(this.button49_Click);
+            this.btnLB_MeasureBurst_DBM.Location = new System.Drawing.Point(410, 206);
+            this.btnLB_MeasureBurst_DBM.Name = "btnLB_MeasureBurst_DBM";
+            this.btnLB_MeasureBurst_DBM.Size = new System.Drawing.Size(141, 23);
+            this.btnLB_MeasureBurst_DBM.Text = "LB_MeasureBurst_DBM( )";
+            this.btnLB_MeasureBurst_DBM.Click += new System.EventHandler(this.btnLB_MeasureBurst_DBM_Click);
             // 
             // lblLB_GetAverages
             // 
@@ -3363,7 +3363,7 @@ namespace BelriLia
             this.btnCopy.Name = "btnCopy";
             this.btnCopy.Size = new System.Drawing.Size(141, 23);
             this.btnCopy.Text = "Copy to Clipboard";
-            this.btnCopy.Click += new System.EventHandler(this.btnCopy_Click_1);
+            this.btnCopy.Click += new System.EventHandler(this.btnCopy_Click);
             // 
             // lblPP_GetTrace
             // 
@@ -3470,7 +3470,7 @@ namespace BelriLia
             this.tabPPMarkers.Controls.Add(this.lblSetGetMarkerPosition);
             this.tabPPMarkers.Controls.Add(this.btnGetMarkerPosition);
             this.tabPPMarkers.Controls.Add(this.lblGetMarkerPosition);
-            this.tabPPMarkers.Controls.Add(this.button2);
+            this.tabPPMarkers.Controls.Add(this.btnPP_GetMarkerPositionTime);
             this.tabPPMarkers.Controls.Add(this.lblGetMarkerTime);
             this.tabPPMarkers.Controls.Add(this.btnGetMarkerAmp);
             this.tabPPMarkers.Controls.Add(this.lblGetMarkerAmp);
@@ -3816,13 +3816,13 @@ namespace BelriLia
             this.lblGetMarkerPosition.Name = "lblGetMarkerPosition";
             this.lblGetMarkerPosition.Size = new System.Drawing.Size(316, 20);
             // 
-            // button2
+            // btnPP_GetMarkerPositionTime
             // 
-            this.button2.Location = new System.Drawing.Point(440, 331);
-            this.button2.Name = "button2";
-            this.button2.Size = new System.Drawing.Size(160, 23);
-            this.button2.Text = "PP_GetMarkerPositionTime";
-            this.button2.Click += new System.EventHandler(this.button2_Click_2);
+            this.btnPP_GetMarkerPositionTime.Location = new System.Drawing.Point(440, 331);
+            this.btnPP_GetMarkerPositionTime.Name = "btnPP_GetMarkerPositionTime";
+            this.btnPP_GetMarkerPositionTime.Size = new System.Drawing.Size(160, 23);
+            this.btnPP_GetMarkerPositionTime.Text = "PP_GetMarkerPositionTime";
+            this.btnPP_GetMarkerPositionTime.Click += new System.EventHandler(this.btnPP_GetMarkerPositionTime_Click);
             // 
             // lblGetMarkerTime
             // 
@@ -4097,14 +4097,14 @@ namespace BelriLia
             this.tabDiag.Controls.Add(this.groupBox1);
             this.tabDiag.Controls.Add(this.lstDiagRslt);
             this.tabDiag.Controls.Add(this.btnClrDiagList);
-            this.tabDiag.Controls.Add(this.button1);
+            this.tabDiag.Controls.Add(this.btnLB_DiagStoreCoeff);
             this.tabDiag.Controls.Add(this.cmdDiagSweep);
             this.tabDiag.Controls.Add(this.lblDiagSweepPass);
             this.tabDiag.Controls.Add(this.lblDiagSweepFail);
             this.tabDiag.Controls.Add(this.groupBox2);
-            this.tabDiag.Controls.Add(this.button48);
-            this.tabDiag.Controls.Add(this.button47);
-            this.tabDiag.Controls.Add(this.listBox1);
+            this.tabDiag.Controls.Add(this.btnLB_DiagGetRawBuff);
+            this.tabDiag.Controls.Add(this.btnClearRawBuff);
+            this.tabDiag.Controls.Add(this.lstRawBuff);
             this.tabDiag.Name = "tabDiag";
             this.tabDiag.Text = "Diag";
             // 
@@ -4225,13 +4225,13 @@ namespace BelriLia
             this.btnClrDiagList.Text = "Clear List";
             this.btnClrDiagList.Click += new System.EventHandler(this.btnClr_Click);
             // 
-            // button1
+            // btnLB_DiagStoreCoeff
             // 
-            this.button1.Location = new System.Drawing.Point(470, 6);
-            this.button1.Name = "button1";
-            this.button1.Size = new System.Drawing.Size(141, 23);
-            this.button1.Text = "LB_DiagStoreCoeff";
-            this.button1.Click += new System.EventHandler(this.button1_Click_1);
+            this.btnLB_DiagStoreCoeff.Location = new System.Drawing.Point(470, 6);
+            this.btnLB_DiagStoreCoeff.Name = "btnLB_DiagStoreCoeff";
+            this.btnLB_DiagStoreCoeff.Size = new System.Drawing.Size(141, 23);
+            this.btnLB_DiagStoreCoeff.Text = "LB_DiagStoreCoeff";
+            this.btnLB_DiagStoreCoeff.Click += new System.EventHandler(this.btnLB_DiagStoreCoeff_Click);
             // 
             // cmdDiagSweep
             // 
@@ -4294,28 +4294,28 @@ namespace BelriLia
             this.udDiagSweepInterval.ValueChanged += new System.EventHandler(this.udDiagSweepInterval_ValueChanged);
             this.tt.SetToolTip(this.udDiagSweepInterval, "Sweep interval (ms)");
             // 
-            // button48
+            // btnLB_DiagGetRawBuff
             // 
-            this.button48.Location = new System.Drawing.Point(470, 144);
-            this.button48.Name = "button48";
-            this.button48.Size = new System.Drawing.Size(141, 23);
-            this.button48.Text = "LB_DiagGetRawBuff";
-            this.button48.Click += new System.EventHandler(this.button48_Click);
+            this.btnLB_DiagGetRawBuff.Location = new System.Drawing.Point(470, 144);
+            this.btnLB_DiagGetRawBuff.Name = "btnLB_DiagGetRawBuff";
+            this.btnLB_DiagGetRawBuff.Size = new System.Drawing.Size(141, 23);
+            this.btnLB_DiagGetRawBuff.Text = "LB_DiagGetRawBuff";
+            this.btnLB_DiagGetRawBuff.Click += new System.EventHandler(this.btnLB_DiagGetRawBuff_Click);
             // 
-            // button47
+            // btnClearRawBuff
             // 
-            this.button47.Location = new System.Drawing.Point(617, 144);
-            this.button47.Name = "button47";
-            this.button47.Size = new System.Drawing.Size(100, 23);
-            this.button47.Text = "Clear";
-            this.button47.Click += new System.EventHandler(this.button47_Click);
+            this.btnClearRawBuff.Location = new System.Drawing.Point(617, 144);
+            this.btnClearRawBuff.Name = "btnClearRawBuff";
+            this.btnClearRawBuff.Size = new System.Drawing.Size(100, 23);
+            this.btnClearRawBuff.Text = "Clear";
+            this.btnClearRawBuff.Click += new System.EventHandler(this.btnClearRawBuff_Click);
             // 
-            // listBox1
+            // lstRawBuff
             // 
-            this.listBox1.IntegralHeight = false;
-            this.listBox1.Location = new System.Drawing.Point(470, 173);
-            this.listBox1.Name = "listBox1";
-            this.listBox1.Size = new System.Drawing.Size(247, 258);
+            this.lstRawBuff.IntegralHeight = false;
+            this.lstRawBuff.Location = new System.Drawing.Point(470, 173);
+            this.lstRawBuff.Name = "lstRawBuff";
+            this.lstRawBuff.Size = new System.Drawing.Size(247, 258);
             // 
             // RgrTest_Tabbed
             // 

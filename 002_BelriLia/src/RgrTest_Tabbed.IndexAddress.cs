@@ -34,7 +34,7 @@ namespace BelriLia
             InitializeComponent();
         }
 
-        private void button1_Click(object sender, EventArgs e)
+        private void btnCloseAll_Click(object sender, EventArgs e)
         {
             Close();
         }

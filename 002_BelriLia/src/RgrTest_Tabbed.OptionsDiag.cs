@@ -667,7 +667,7 @@ namespace BelriLia
             else lblGetMarkerPosition.Text = MSG_FAILED;
         }
 
-        private void button2_Click_2(object sender, EventArgs e)
+        private void btnPP_GetMarkerPositionTime_Click(object sender, EventArgs e)
         {
             int rslt = 0;
             int addr = currAddr;
@@ -690,19 +690,19 @@ namespace BelriLia
             lblGetMarkerTime.Text = tag.ToString("##0.00### usec") + ":   " + Amp.ToString("##0.0##");
         }
 
-        private void button1_Click_1(object sender, EventArgs e)
+        private void btnLB_DiagStoreCoeff_Click(object sender, EventArgs e)
         {
             int addr = currAddr;
             int rslt = 0;
             rslt = LB_API2_Declarations.LB_DiagStoreCoeff(addr);
         }
 
-        private void button47_Click(object sender, EventArgs e)
+        private void btnClearRawBuff_Click(object sender, EventArgs e)
         {
-            listBox1.Items.Clear();
+            lstRawBuff.Items.Clear();
         }
 
-        private void button48_Click(object sender, EventArgs e)
+        private void btnLB_DiagGetRawBuff_Click(object sender, EventArgs e)
         {
             int addr = currAddr;
             int i, rslt = 0;
@@ -718,7 +718,7 @@ namespace BelriLia
             rslt = LB_API2_Declarations.LB_DiagGetRawBuff(addr, rf1_info_buf, rf1_data_buf, rf2_info_buf, rf2_data_buf);
             if (rslt < 1)
             {
-                listBox1.Items.Add(MSG_FAILED);
+                lstRawBuff.Items.Add(MSG_FAILED);
                 return;
             }
             rawbuff.Append(rf1_info_buf[0].ToString("#####0") + "\n");
@@ -726,14 +726,14 @@ namespace BelriLia
             for (i = 0; i < 126; i++)
             {
                 rawbuff.Append(rf1_data_buf[i].ToString("#####0") + "\n");
-                listBox1.Items.Add(rf1_data_buf[i].ToString("#####0"));
+                lstRawBuff.Items.Add(rf1_data_buf[i].ToString("#####0"));
             }
             rawbuff.Append(rf2_info_buf[0].ToString("#####0") + "\n");
             rawbuff.Append(rf2_info_buf[1].ToString("#####0") + "\n");
             for (i = 0; i < 126; i++)
             {
                 rawbuff.Append(rf2_data_buf[i].ToString("#####0") + "\n");
-                listBox1.Items.Add(rf2_data_buf[i].ToString("#####0"));
+                lstRawBuff.Items.Add(rf2_data_buf[i].ToString("#####0"));
             }
 
             //Copy buffer to clipboard

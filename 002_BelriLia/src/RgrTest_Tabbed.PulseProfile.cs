@@ -279,7 +279,7 @@ namespace BelriLia
         #endregion
 
         #region Clipboard Support
-        private void btnCopy_Click_1(object sender, System.EventArgs e)
+        private void btnCopy_Click(object sender, System.EventArgs e)
         {
             try
             {

@@ -727,13 +727,13 @@ namespace BelriLia
             private Label lblPulseEdgesPos;
             private Button btnPP_GetPulseEdgesPosition;
             private Label lblGetMarkerTime;
-            private Button button2;
+            private Button btnPP_GetMarkerPositionTime;
             private Label lblGetMarkerPosition;
             private Button btnGetMarkerPosition;
-            private Button button1;
-            private Button button48;
-            private Button button47;
-            private ListBox listBox1;
+            private Button btnLB_DiagStoreCoeff;
+            private Button btnLB_DiagGetRawBuff;
+            private Button btnClearRawBuff;
+            private ListBox lstRawBuff;
             private Label lblGetDeltaMarkerTime;
             private Button btnGetDeltaMarkerTime;
             private Button cmdDiagSweep;
@@ -765,7 +765,7 @@ namespace BelriLia
             private NumericUpDown udBurstTime;
             private NumericUpDown udBurstDelay;
             private Label lblBurstPeak;
-            private Button button49;
+            private Button btnLB_MeasureBurst_DBM;
             private Label lblPP_GetTimeOut;
             private Button btnPP_GetTimeOut;
             private NumericUpDown udPP_SetTimeOut;

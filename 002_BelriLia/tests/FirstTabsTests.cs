@@ -18,10 +18,10 @@ public class FirstTabsTests
         return f;
     }
 
-    // Clicks btn+name (button49 as is) and reads lbl+name, or the control given.
+    // Clicks btn+name and reads lbl+name, or the control given.
     static string Do(Form f, string name, string read = null)
     {
-        Click(f, name.StartsWith("button") ? name : "btn" + name);
+        Click(f, "btn" + name);
         return Text(f, read ?? "lbl" + name);
     }
 
@@ -193,10 +193,10 @@ public class FirstTabsTests
     {
         using var f = Open(1);   // 500 us from 500 us on: a quarter of the time at the pulse top
         Put(f, "cboSetTTLTriggerInEnabled", 0);
-        Do(f, "button49", "lblBurstPeak");
+        Do(f, "LB_MeasureBurst_DBM", "lblBurstPeak");
         Assert.Equal(new[] { "-5.0", "-11.02059", "-70.0" }, new[] { "lblBurstPeak", "lblBurstAvg", "lblBurstMin" }.Select(n => Text(f, n)));
         Set(f, "chkBurstTrigExt", true);
-        Assert.Equal("Error", Do(f, "button49", "lblBurstPeak"));
+        Assert.Equal("Error", Do(f, "LB_MeasureBurst_DBM", "lblBurstPeak"));
     }
 
     [Fact]
@@ -340,7 +340,7 @@ public class FirstTabsTests
         Assert.Equal("Failed", Do(f, "LB_MeasureCW"));
         Assert.Equal("Failed", Do(f, "LB_GetLimitEnabled", "lblLB_GetLimitEnabled_Rslt"));
         Assert.Equal("Failed", Do(f, "GetTTLTriggerInTimeOut"));
-        Assert.Equal("Error", Do(f, "button49", "lblBurstPeak"));
+        Assert.Equal("Error", Do(f, "LB_MeasureBurst_DBM", "lblBurstPeak"));
         Assert.Equal("Error on get...", Do(f, "LB_SetPulseReference"));
         Assert.Equal("Error - PP_GetPulseEdgesPosition", Do(f, "PP_GetPulseEdgesPosition", "lblPulseEdgesPos"));
         Assert.Equal("Error - PP_GetPulseEdgesTime", Do(f, "PP_GetPulseEdgesTime", "lblPulseEdgesTime"));

@@ -164,7 +164,7 @@ public class ProfileTabsTests : IDisposable
         Set(f, "btnPP_SetMarkerMode", "cboPP_SetMarkerMode", 2);
         Click(f, "btnPP_GetMarkerMode");
         Set(f, "btnSetGetMarkerPosition", "udSetGetMarkerPosition", 49);
-        foreach (var b in new[] { "btnGetMarkerPosition", "button2", "btnGetMarkerAmp", "btnGetMarkerDeltaAmp", "btnGetDeltaMarkerTime" })
+        foreach (var b in new[] { "btnGetMarkerPosition", "btnPP_GetMarkerPositionTime", "btnGetMarkerAmp", "btnGetMarkerDeltaAmp", "btnGetDeltaMarkerTime" })
             Click(f, b);
         Assert.Equal(new[] { "Success", "MKR_DELTA", "Success", "49  -70.0", "-1.00 usec:   -70.0", "-70.0 dBm", "-80.0 dBm", "-101.00 usec:   -80.0" },
             new[] { "lblPP_SetMarkerMode", "lblPP_GetMarkerMode", "lblSetGetMarkerPosition", "lblGetMarkerPosition", "lblGetMarkerTime",
@@ -281,13 +281,13 @@ public class ProfileTabsTests : IDisposable
     public void Diag_RawBuffersListedAndCopied()
     {
         using var f = Open();
-        Click(f, "button48");
-        var list = f.Ctl<ListBox>("listBox1").Items;
+        Click(f, "btnLB_DiagGetRawBuff");
+        var list = f.Ctl<ListBox>("lstRawBuff").Items;
         Assert.Equal((252, "2048", "2173", "2048", "1923"), (list.Count, list[0], list[125], list[126], list[251]));
         var clip = Clipboard.GetText().Split('\n');
         Assert.Equal(new[] { "126", "1", "2048", "2173", "126", "2", "2048", "1923", "" },
         new[] { 0, 1, 2, 127, 128, 129, 130, 255, 256 }.Select(i => clip[i]));
-        Click(f, "button47");
+        Click(f, "btnClearRawBuff");
         Assert.Empty(list);
     }
 

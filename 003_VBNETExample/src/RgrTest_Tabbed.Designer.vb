@@ -97,7 +97,7 @@ Partial Class RgrTest_Tabbed
         Me.udBurstTime = New System.Windows.Forms.NumericUpDown()
         Me.udBurstDelay = New System.Windows.Forms.NumericUpDown()
         Me.lblBurstPeak = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnLB_MeasureBurst_DBM = New System.Windows.Forms.Button()
         Me.lblLB_GetAverages = New System.Windows.Forms.Label()
         Me.lblLB_SetFrequency = New System.Windows.Forms.Label()
         Me.ckPulsePF = New System.Windows.Forms.CheckBox()
@@ -1096,7 +1096,7 @@ Partial Class RgrTest_Tabbed
         Me.tabInitCW.Controls.Add(Me.udBurstTime)
         Me.tabInitCW.Controls.Add(Me.udBurstDelay)
         Me.tabInitCW.Controls.Add(Me.lblBurstPeak)
-        Me.tabInitCW.Controls.Add(Me.Button1)
+        Me.tabInitCW.Controls.Add(Me.btnLB_MeasureBurst_DBM)
         Me.tabInitCW.Controls.Add(Me.lblLB_GetAverages)
         Me.tabInitCW.Controls.Add(Me.lblLB_SetFrequency)
         Me.tabInitCW.Controls.Add(Me.ckPulsePF)
@@ -1248,14 +1248,14 @@ Partial Class RgrTest_Tabbed
         Me.lblBurstPeak.Text = "-"
         Me.lblBurstPeak.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'Button1
+        'btnLB_MeasureBurst_DBM
         '
-        Me.Button1.Location = New System.Drawing.Point(410, 206)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(141, 23)
-        Me.Button1.TabIndex = 136
-        Me.Button1.Text = "LB_MeasureBurst_DBM( )"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnLB_MeasureBurst_DBM.Location = New System.Drawing.Point(410, 206)
+        Me.btnLB_MeasureBurst_DBM.Name = "btnLB_MeasureBurst_DBM"
+        Me.btnLB_MeasureBurst_DBM.Size = New System.Drawing.Size(141, 23)
+        Me.btnLB_MeasureBurst_DBM.TabIndex = 136
+        Me.btnLB_MeasureBurst_DBM.Text = "LB_MeasureBurst_DBM( )"
+        Me.btnLB_MeasureBurst_DBM.UseVisualStyleBackColor = True
         '
         'lblLB_GetAverages
         '

@@ -28,7 +28,7 @@ Partial Public Class RgrTest_Tabbed
     Private WithEvents lblSetRecorderOutSetup As System.Windows.Forms.Label
     Private WithEvents udSetRecorderOutSetup_Zero As System.Windows.Forms.NumericUpDown
     Private WithEvents btnClose As System.Windows.Forms.Button
-    Private WithEvents Button1 As System.Windows.Forms.Button
+    Private WithEvents btnLB_MeasureBurst_DBM As System.Windows.Forms.Button
     Private WithEvents lblBurstPeak As System.Windows.Forms.Label
     Private WithEvents udBurstTime As System.Windows.Forms.NumericUpDown
     Private WithEvents udBurstDelay As System.Windows.Forms.NumericUpDown

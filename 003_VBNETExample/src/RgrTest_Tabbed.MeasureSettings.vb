@@ -181,7 +181,7 @@ Partial Public Class RgrTest_Tabbed
         If tmrPulse.Enabled Then MeasPulse()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub btnLB_MeasureBurst_DBM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_MeasureBurst_DBM.Click
         Dim peak, avg, min As Double
 
         ' Delay and time are in usec; the three results are in dBm.

@@ -188,7 +188,7 @@ Public Class MeasureAndSettingsTests
     <Fact>
     Public Sub BurstReading()
         Using form As Form = Sensor1Form()
-            Click(form, "Button1")
+            Click(form, "btnLB_MeasureBurst_DBM")
             Assert.Equal({"10.0", "0.0", "-70.0"}, {Text(form, "lblBurstPeak"), Text(form, "lblBurstAvg"), Text(form, "lblBurstMin")})
         End Using
     End Sub
@@ -200,7 +200,7 @@ Public Class MeasureAndSettingsTests
             Ctl(Of NumericUpDown)(form, "udAddress").Value = 1
             Click(form, "btnLB_InitializeSensor_SN")
             Click(form, "btnLB_MeasureCW")
-            Click(form, "Button1")
+            Click(form, "btnLB_MeasureBurst_DBM")
             Click(form, "btnLB_GetOffset")
             Click(form, "btnLB_SetPulseReference")
             Click(form, "btnLB_SetResponse")
