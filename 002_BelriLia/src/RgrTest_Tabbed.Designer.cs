@@ -70,11 +70,11 @@ namespace BelriLia
                     if (traceLen > 0)
                     { // keep going
 
-                        int timedOut = 0;
+                        int count = 0;
                         double dbm = 0;
 
                         trAry = new double[traceLen];
-                        err = LB_API2_Declarations.PP_GetTrace(addr, ref trAry[0], traceLen, ref timedOut);
+                        err = LB_API2_Declarations.PP_GetTrace(addr, ref trAry[0], traceLen, ref count);
 
                         var loopTo = trAry.GetUpperBound(0);
                         for (int i = trAry.GetLowerBound(0); i <= loopTo; i++)
@@ -225,7 +225,7 @@ namespace BelriLia
         #region "Disposed"
         protected override void Dispose(bool disposing)
         {
-            var err = LB_API2_Declarations.StopSocket();
+            LB_API2_Declarations.StopSocket();
 
             if (disposing && components != null)
             {
@@ -530,7 +530,7 @@ namespace BelriLia
             this.btnPP_SetTriggerSoure = new System.Windows.Forms.Button();
             this.cboPP_SetTriggerSoure = new System.Windows.Forms.ComboBox();
             this.lblPP_SetTriggerSoure = new System.Windows.Forms.Label();
-            this.bntPP_GetTriggerSoure = new System.Windows.Forms.Button();
+            this.btnPP_GetTriggerSoure = new System.Windows.Forms.Button();
             this.lblPP_GetTriggerSoure = new System.Windows.Forms.Label();
             this.btnPP_SetFilter = new System.Windows.Forms.Button();
             this.cboPP_SetFilter = new System.Windows.Forms.ComboBox();
@@ -2865,7 +2865,7 @@ namespace BelriLia
             this.tabPPSetup.Controls.Add(this.btnPP_SetTriggerSoure);
             this.tabPPSetup.Controls.Add(this.cboPP_SetTriggerSoure);
             this.tabPPSetup.Controls.Add(this.lblPP_SetTriggerSoure);
-            this.tabPPSetup.Controls.Add(this.bntPP_GetTriggerSoure);
+            this.tabPPSetup.Controls.Add(this.btnPP_GetTriggerSoure);
             this.tabPPSetup.Controls.Add(this.lblPP_GetTriggerSoure);
             this.tabPPSetup.Controls.Add(this.btnPP_SetFilter);
             this.tabPPSetup.Controls.Add(this.cboPP_SetFilter);
@@ -3170,13 +3170,13 @@ namespace BelriLia
             this.lblPP_SetTriggerSoure.Name = "lblPP_SetTriggerSoure";
             this.lblPP_SetTriggerSoure.Size = new System.Drawing.Size(120, 20);
             // 
-            // bntPP_GetTriggerSoure
+            // btnPP_GetTriggerSoure
             // 
-            this.bntPP_GetTriggerSoure.Location = new System.Drawing.Point(445, 227);
-            this.bntPP_GetTriggerSoure.Name = "bntPP_GetTriggerSoure";
-            this.bntPP_GetTriggerSoure.Size = new System.Drawing.Size(141, 23);
-            this.bntPP_GetTriggerSoure.Text = "PP_GetTriggerSource";
-            this.bntPP_GetTriggerSoure.Click += new System.EventHandler(this.bntPP_GetTriggerSoure_Click);
+            this.btnPP_GetTriggerSoure.Location = new System.Drawing.Point(445, 227);
+            this.btnPP_GetTriggerSoure.Name = "btnPP_GetTriggerSoure";
+            this.btnPP_GetTriggerSoure.Size = new System.Drawing.Size(141, 23);
+            this.btnPP_GetTriggerSoure.Text = "PP_GetTriggerSource";
+            this.btnPP_GetTriggerSoure.Click += new System.EventHandler(this.btnPP_GetTriggerSoure_Click);
             // 
             // lblPP_GetTriggerSoure
             // 

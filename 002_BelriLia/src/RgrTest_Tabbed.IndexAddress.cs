@@ -1,7 +1,6 @@
 using System;
 using System.Windows.Forms;
 using System.Text;
-using BelriLia;
 
 namespace BelriLia
 {
@@ -28,9 +27,7 @@ namespace BelriLia
 
         public RgrTest_Tabbed()
         {
-            int stat;
-
-            stat = LB_API2_Declarations.StartSocket();
+            LB_API2_Declarations.StartSocket();
             InitializeComponent();
         }
 
@@ -879,7 +876,7 @@ namespace BelriLia
             int s = 0;
             // The plain call leaves pass_fail at NO_DETERMINATION. Only the pass/fail call fills
             // it, and only then is it appended to the label.
-            if (!(ckCWPF.Checked == true))
+            if (!ckCWPF.Checked)
             {
                 s = LB_API2_Declarations.LB_MeasureCW(addr, ref power);
             }
@@ -919,7 +916,7 @@ namespace BelriLia
                         lblLB_MeasureCW.Text = String.Format("{0:E} W", power);
                         break;
                 }
-                if (ckCWPF.Checked == true)
+                if (ckCWPF.Checked)
                 {
                     lblLB_MeasureCW.Text = lblLB_MeasureCW.Text + " - " + pass_fail.ToString();
                 }
@@ -938,7 +935,7 @@ namespace BelriLia
 
             // Same choice as for CW: pass_fail is filled and shown only when the pass/fail box is
             // checked.
-            if (!(ckPulsePF.Checked == true))
+            if (!ckPulsePF.Checked)
             {
                 s = LB_API2_Declarations.LB_MeasurePulse(addr, ref powerP, ref powerPk, ref powerC, ref dc);
             }
@@ -974,7 +971,7 @@ namespace BelriLia
                         lblLB_MeasurePulse.Text = String.Format("Pulse={0:E} W,  Peak={1:E} W, CW={2:E} W, DC={3:F}%,", powerP, powerPk, powerC, dc * 100.0);
                         break;
                 }
-                if (ckPulsePF.Checked == true)
+                if (ckPulsePF.Checked)
                 {
                     lblLB_MeasurePulse.Text = lblLB_MeasurePulse.Text + " - " + pass_fail.ToString();
                 }

@@ -1357,7 +1357,7 @@ namespace BelriLia
 				lblPP_GetTriggerLevel.Text		= string.Format("{0:F3} dBm : ", trigLevel) + MSG_SUCCESS;
 		}
 
-		private void bntPP_GetTriggerSoure_Click(object sender, System.EventArgs e)
+		private void btnPP_GetTriggerSoure_Click(object sender, System.EventArgs e)
 		{
 			int addr;
 			LB_API2_Declarations.TRIGGER_SOURCE trigSrc;

@@ -381,9 +381,9 @@ namespace BelriLia
                 // The driver writes through a reference to the first element. The array must hold
                 // at least 6 bytes, one per serial character.
                 byte[] serNum = new byte[6];
-                int readIdx = currIdx;
                 // The read uses the same index as the write. This assumes the replugged sensor
                 // keeps its position in the device list.
+                int readIdx = currIdx;
                 rslt = LB_API2_Declarations.LB_GetSerNo_Idx(readIdx, ref serNum[0]);
                 if (rslt >= 1) lblLB_SetSerialNumber.Text = "Success: " + ASCIIText.GetString(serNum);
                 else lblLB_SetSerialNumber.Text = MSG_FAILED;
@@ -465,7 +465,7 @@ namespace BelriLia
         /// </summary>
         private double DBM2WATTS(double DBM)
         {
-            return Math.Pow(Convert.ToDouble(10.0), (DBM / 10.0)) * 1e-3;
+            return Math.Pow(10.0, (DBM / 10.0)) * 1e-3;
         }
         /// <summary>
         /// This is the inverse of DBM2WATTS: 1 W gives 30 dBm. Zero watts gives negative infinity,
@@ -672,8 +672,8 @@ namespace BelriLia
             int rslt = 0;
             int addr = currAddr;
             int idx = currMarkerIdx;
-            double tag = 0;
-            rslt = LB_API2_Declarations.PP_GetMarkerPositionTime(addr, idx, ref tag);
+            double time = 0;
+            rslt = LB_API2_Declarations.PP_GetMarkerPositionTime(addr, idx, ref time);
             if (rslt <= 0)
             {
                 lblGetMarkerTime.Text = MSG_FAILED;
@@ -687,7 +687,7 @@ namespace BelriLia
                 return;
             }
             // The custom format puts the literal " usec" after the time value.
-            lblGetMarkerTime.Text = tag.ToString("##0.00### usec") + ":   " + Amp.ToString("##0.0##");
+            lblGetMarkerTime.Text = time.ToString("##0.00### usec") + ":   " + Amp.ToString("##0.0##");
         }
 
         private void btnLB_DiagStoreCoeff_Click(object sender, EventArgs e)
@@ -748,8 +748,8 @@ namespace BelriLia
             int rslt = 0;
             int addr = currAddr;
             int idx = currMarkerIdx;
-            double tag = 0;
-            rslt = LB_API2_Declarations.PP_GetMarkerDeltaTime(addr, idx, ref tag);
+            double time = 0;
+            rslt = LB_API2_Declarations.PP_GetMarkerDeltaTime(addr, idx, ref time);
             if (rslt <= 0)
             {
                 lblGetDeltaMarkerTime.Text = MSG_FAILED;
@@ -764,7 +764,7 @@ namespace BelriLia
                 return;
             }
 
-            lblGetDeltaMarkerTime.Text = tag.ToString("##0.00### usec") + ":   " + Amp.ToString("##0.0##");
+            lblGetDeltaMarkerTime.Text = time.ToString("##0.00### usec") + ":   " + Amp.ToString("##0.0##");
         }
 
 

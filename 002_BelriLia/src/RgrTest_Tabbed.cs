@@ -364,7 +364,7 @@ namespace BelriLia
             private Label lblGetSweepTime;
             private Button btnPP_GetTraceLength;
             private Label lblPP_GetTraceLength;
-            private Button bntPP_GetTriggerSoure;
+            private Button btnPP_GetTriggerSoure;
             private Label lblPP_GetTriggerSoure;
             private Button btnPP_SetTriggerSoure;
             private ComboBox cboPP_SetTriggerSoure;

@@ -93,7 +93,7 @@ public class ProfileTabsTests : IDisposable
             ("btnPP_SetTraceAvgs", "udPP_SetTraceAvgs_Avgs", 8m, "btnPP_GetTraceAvgs", "8 : Success"),
             ("btnPP_SetAvgMode", "cboPP_SetAvgMode", 1m, "btnPP_GetAvgMode", "AVG_LINEAR : Success"),
             ("btnPP_SetTriggerLevel", "udPP_SetTriggerLevel_Level", -12.5m, "btnPP_GetTriggerLevel", "-12.500 dBm : Success"),
-            ("btnPP_SetTriggerSoure", "cboPP_SetTriggerSoure", 1m, "bntPP_GetTriggerSoure", "INT_LEVEL : Success"),
+            ("btnPP_SetTriggerSoure", "cboPP_SetTriggerSoure", 1m, "btnPP_GetTriggerSoure", "INT_LEVEL : Success"),
             ("btnPP_SetFilter", "cboPP_SetFilter", 4m, "btnPP_GetFilter", "FLT_10MHZ : Success"),
             ("btnPP_SetPoles", "cboPP_SetPoles", 1m, "btnPP_GetPoles", "TWO_POLES : Success"),
             ("btnPP_SetTriggerOut", "cboPP_SetTriggerOut", 2m, "btnPP_GetTriggerOut", "Success: TRG_OUT_DURING_SWEEP"),
