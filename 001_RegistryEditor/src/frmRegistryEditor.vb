@@ -82,9 +82,9 @@ Public Class frmRegistryEditor
 
         My.Computer.Registry.SetValue(socketNumberKeyName, "", udSocketNumber.Value.ToString)
         ' Any index other than 0 is written as "1".
-        My.Computer.Registry.SetValue(startServerKeyName, "", IIf((cboStartServer.SelectedIndex = 0), "0", "1"))
-        My.Computer.Registry.SetValue(useINIFileKeyName, "", IIf((cboUseINIFile.SelectedIndex = 0), "0", "1"))
-        My.Computer.Registry.SetValue(makeSensorVisibleKeyName, "", IIf((cboMakeServerVisible.SelectedIndex = 0), "0", "1"))
+        My.Computer.Registry.SetValue(startServerKeyName, "", IIf((cboStartServer.SelectedIndex = falseIndex_List), "0", "1"))
+        My.Computer.Registry.SetValue(useINIFileKeyName, "", IIf((cboUseINIFile.SelectedIndex = falseIndex_List), "0", "1"))
+        My.Computer.Registry.SetValue(makeSensorVisibleKeyName, "", IIf((cboMakeServerVisible.SelectedIndex = falseIndex_List), "0", "1"))
 
         ' Stores the 1/0 encoding used above next to the settings on every save.
         My.Computer.Registry.SetValue(trueValueKeyName, "", "1")

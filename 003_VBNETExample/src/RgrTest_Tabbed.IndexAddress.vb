@@ -98,21 +98,21 @@ Partial Public Class RgrTest_Tabbed
             ' sensors, the list is empty but sensDesc still holds the earlier entries, so the
             ' lengths differ and the click is ignored.
             If sensDesc.Length = lstLB_SensorList.Items.Count Then
-                Dim foo As Integer = lstLB_SensorList.SelectedIndex
+                Dim selIdx As Integer = lstLB_SensorList.SelectedIndex
 
                 ' SelectedIndex is -1 when the click selects no row. That case is skipped so that
                 ' sensDesc is never read at -1.
-                If foo >= 0 Then
-                    currIdx = sensDesc(foo).DeviceIndex
+                If selIdx >= 0 Then
+                    currIdx = sensDesc(selIdx).DeviceIndex
                     ' Setting Value raises ValueChanged, which assigns the same value to currIdx
                     ' again. A value outside the control's Minimum and Maximum throws
                     ' ArgumentOutOfRangeException.
                     udIndex.Value = currIdx
 
-                    currAddr = sensDesc(foo).DeviceAddress
+                    currAddr = sensDesc(selIdx).DeviceAddress
                     udAddress.Value = currAddr
 
-                    currSN = sensDesc(foo).SN
+                    currSN = sensDesc(selIdx).SN
                     txtSerNo.Text = currSN
 
                     ' load options
@@ -198,12 +198,12 @@ Partial Public Class RgrTest_Tabbed
     End Sub
 
     Private Sub btnLB_GetAddress_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAddress_Idx.Click
-        Dim foo As Integer = LB_GetAddress_Idx(currIdx)
+        Dim retVal As Integer = LB_GetAddress_Idx(currIdx)
 
         ' Only a positive result is shown as an address, and zero or a negative value is reported
         ' as an error.
-        If foo > 0 Then
-            lblLB_GetAddress_Idx.Text = foo.ToString
+        If retVal > 0 Then
+            lblLB_GetAddress_Idx.Text = retVal.ToString
         Else
             lblLB_GetAddress_Idx.Text = MSG_ERROR
         End If
@@ -211,19 +211,19 @@ Partial Public Class RgrTest_Tabbed
     End Sub
 
     Private Sub btnLB_GetAddress_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetAddress_SN.Click
-        Dim foo As Integer = LB_GetAddress_SN(currSN)
+        Dim retVal As Integer = LB_GetAddress_SN(currSN)
 
-        If foo > 0 Then
-            lblLB_GetAddress_SN.Text = foo.ToString
+        If retVal > 0 Then
+            lblLB_GetAddress_SN.Text = retVal.ToString
         Else
             lblLB_GetAddress_SN.Text = MSG_ERROR
         End If
     End Sub
 
     Private Sub btnLB_SetAddress_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAddress_Idx.Click
-        Dim foo As Integer = LB_SetAddress_Idx(currIdx, udLB_SetAddress_Idx_Address.Value)
+        Dim retVal As Integer = LB_SetAddress_Idx(currIdx, udLB_SetAddress_Idx_Address.Value)
 
-        If foo > 0 Then
+        If retVal > 0 Then
             lblLB_SetAddress_Idx.Text = MSG_SUCCESS
         Else
             lblLB_SetAddress_Idx.Text = MSG_ERROR
@@ -232,9 +232,9 @@ Partial Public Class RgrTest_Tabbed
 
     Private Sub btnLB_SetAddress_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAddress_SN.Click
         ' The new address is read from the same up-down control that the index variant uses.
-        Dim foo As Integer = LB_SetAddress_SN(currSN, udLB_SetAddress_Idx_Address.Value)
+        Dim retVal As Integer = LB_SetAddress_SN(currSN, udLB_SetAddress_Idx_Address.Value)
 
-        If foo > 0 Then
+        If retVal > 0 Then
             lblLB_SetAddress_SN.Text = MSG_SUCCESS
         Else
             lblLB_SetAddress_SN.Text = MSG_ERROR
@@ -243,9 +243,9 @@ Partial Public Class RgrTest_Tabbed
     End Sub
 
     Private Sub btnLB_ChangeAddress_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_ChangeAddress.Click
-        Dim foo As Integer = LB_ChangeAddress(currAddr, udLB_ChangeAddress_NewAddress.Value)
+        Dim retVal As Integer = LB_ChangeAddress(currAddr, udLB_ChangeAddress_NewAddress.Value)
 
-        If foo > 0 Then
+        If retVal > 0 Then
             lblLB_ChangeAddress.Text = MSG_SUCCESS
         Else
             lblLB_ChangeAddress.Text = MSG_ERROR
@@ -254,31 +254,31 @@ Partial Public Class RgrTest_Tabbed
 
     Private Sub btnLB_GetIndex_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetIndex_Addr.Click
 
-        Dim foo As Integer = LB_GetIndex_Addr(currAddr)
+        Dim retVal As Integer = LB_GetIndex_Addr(currAddr)
 
-        If foo > 0 Then
-            lblLB_GetIndex_Addr.Text = foo.ToString
+        If retVal > 0 Then
+            lblLB_GetIndex_Addr.Text = retVal.ToString
         Else
             lblLB_GetIndex_Addr.Text = MSG_ERROR
         End If
     End Sub
 
     Private Sub btnLB_GetIndex_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetIndex_SN.Click
-        Dim foo As Integer = LB_GetIndex_SN(currSN)
+        Dim retVal As Integer = LB_GetIndex_SN(currSN)
 
-        If foo > 0 Then
-            lblLB_GetIndex_SN.Text = foo.ToString
+        If retVal > 0 Then
+            lblLB_GetIndex_SN.Text = retVal.ToString
         Else
             lblLB_GetIndex_SN.Text = MSG_ERROR
         End If
     End Sub
 
     Private Sub btnLB_AddressConflictExists_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_AddressConflictExists.Click
-        Dim foo As Integer = LB_AddressConflictExists()
+        Dim retVal As Integer = LB_AddressConflictExists()
 
         ' Any positive result counts as a conflict. Zero or a negative result, including a failed
         ' call, is shown as false.
-        If foo > 0 Then
+        If retVal > 0 Then
             lblLB_AddressConflictExists.Text = MSG_TRUE
         Else
             lblLB_AddressConflictExists.Text = MSG_FALSE
@@ -286,11 +286,11 @@ Partial Public Class RgrTest_Tabbed
     End Sub
 
     Private Sub btnLB_WillAddressConflict_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_WillAddressConflict.Click
-        Dim foo As Integer = LB_WillAddressConflict(udLB_WillAddressConflict.Value)
+        Dim retVal As Integer = LB_WillAddressConflict(udLB_WillAddressConflict.Value)
 
         ' A positive result means the given address would conflict, and anything else is shown as
         ' false.
-        If foo > 0 Then
+        If retVal > 0 Then
             lblLB_WillAddressConflict.Text = MSG_TRUE
         Else
             lblLB_WillAddressConflict.Text = MSG_FALSE
@@ -299,15 +299,15 @@ Partial Public Class RgrTest_Tabbed
 
     Private Sub btnLB_GetSerNo_Idx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetSerNo_Idx.Click
         Dim retVal As Integer
-        Dim foo As String
+        Dim serNo As String
 
         ' The string is pre-filled with 255 NUL characters so the call has room to write into it.
         ' Only the first six characters are shown, and the rest of the buffer is dropped.
-        foo = New String(ChrW(0), 255)
-        retVal = LB_GetSerNo_Idx(currIdx, foo)
+        serNo = New String(ChrW(0), 255)
+        retVal = LB_GetSerNo_Idx(currIdx, serNo)
 
         If retVal > 0 Then
-            lblLB_GetSerNo_Idx.Text = "Success: " + foo.Substring(0, 6)
+            lblLB_GetSerNo_Idx.Text = "Success: " + serNo.Substring(0, 6)
         Else
             lblLB_GetSerNo_Idx.Text = MSG_FAILURE
         End If
@@ -316,17 +316,17 @@ Partial Public Class RgrTest_Tabbed
 
     Private Sub btnLB_GetSerNo_Addr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_GetSerNo_Addr.Click
         Dim retVal As Integer
-        Dim foo As String
+        Dim serNo As String
 
         ' create a string with 255 chars initialized to 0
-        foo = New String(ChrW(0), 255)
+        serNo = New String(ChrW(0), 255)
 
-        retVal = LB_GetSerNo_Addr(currAddr, foo)
+        retVal = LB_GetSerNo_Addr(currAddr, serNo)
 
         If retVal > 0 Then
             ' Only the first six characters of the returned buffer are displayed, as in the index
             ' variant.
-            lblLB_GetSerNo_Addr.Text = "Success: " + foo.Substring(0, 6)
+            lblLB_GetSerNo_Addr.Text = "Success: " + serNo.Substring(0, 6)
         Else
             lblLB_GetSerNo_Addr.Text = MSG_FAILURE
         End If
