@@ -82,13 +82,13 @@ Public Class frmRegistryEditor
 
         My.Computer.Registry.SetValue(socketNumberKeyName, "", udSocketNumber.Value.ToString)
         ' Any index other than 0 is written as "1".
-        My.Computer.Registry.SetValue(startServerKeyName, "", IIf((cboStartServer.SelectedIndex = falseIndex_List), "0", "1"))
-        My.Computer.Registry.SetValue(useINIFileKeyName, "", IIf((cboUseINIFile.SelectedIndex = falseIndex_List), "0", "1"))
-        My.Computer.Registry.SetValue(makeSensorVisibleKeyName, "", IIf((cboMakeServerVisible.SelectedIndex = falseIndex_List), "0", "1"))
+        My.Computer.Registry.SetValue(startServerKeyName, "", IIf((cboStartServer.SelectedIndex = falseIndex_List), falseValue_Reg, trueValue_Reg))
+        My.Computer.Registry.SetValue(useINIFileKeyName, "", IIf((cboUseINIFile.SelectedIndex = falseIndex_List), falseValue_Reg, trueValue_Reg))
+        My.Computer.Registry.SetValue(makeSensorVisibleKeyName, "", IIf((cboMakeServerVisible.SelectedIndex = falseIndex_List), falseValue_Reg, trueValue_Reg))
 
         ' Stores the 1/0 encoding used above next to the settings on every save.
-        My.Computer.Registry.SetValue(trueValueKeyName, "", "1")
-        My.Computer.Registry.SetValue(falseValueKeyName, "", "0")
+        My.Computer.Registry.SetValue(trueValueKeyName, "", trueValue_Reg)
+        My.Computer.Registry.SetValue(falseValueKeyName, "", falseValue_Reg)
 
 
     End Sub
