@@ -381,9 +381,9 @@ namespace BelriLia
                 // The driver writes through a reference to the first element. The array must hold
                 // at least 6 bytes, one per serial character.
                 byte[] serNum = new byte[6];
+                int readIdx = currIdx;
                 // The read uses the same index as the write. This assumes the replugged sensor
                 // keeps its position in the device list.
-                int readIdx = currIdx;
                 rslt = LB_API2_Declarations.LB_GetSerNo_Idx(readIdx, ref serNum[0]);
                 if (rslt >= 1) lblLB_SetSerialNumber.Text = "Success: " + ASCIIText.GetString(serNum);
                 else lblLB_SetSerialNumber.Text = MSG_FAILED;
