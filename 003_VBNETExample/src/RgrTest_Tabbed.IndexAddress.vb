@@ -231,8 +231,7 @@ Partial Public Class RgrTest_Tabbed
     End Sub
 
     Private Sub btnLB_SetAddress_SN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLB_SetAddress_SN.Click
-        ' The new address is read from the same up-down control that the index variant uses.
-        Dim retVal As Integer = LB_SetAddress_SN(currSN, udLB_SetAddress_Idx_Address.Value)
+        Dim retVal As Integer = LB_SetAddress_SN(currSN, udLB_SetAddress_SN_Addr.Value)
 
         If retVal > 0 Then
             lblLB_SetAddress_SN.Text = MSG_SUCCESS

@@ -65,7 +65,7 @@ Public Class IndexAddressTests
         Ctl(Of NumericUpDown)(form, "udLB_SetAddress_Idx_Address").Value = 20
         Assert.Equal("Success", Shown("btnLB_SetAddress_Idx", "lblLB_SetAddress_Idx"))
         Assert.Equal("20", Shown("btnLB_GetAddress_Idx", "lblLB_GetAddress_Idx"))
-        Ctl(Of NumericUpDown)(form, "udLB_SetAddress_Idx_Address").Value = 21
+        Ctl(Of NumericUpDown)(form, "udLB_SetAddress_SN_Addr").Value = 21
         Assert.Equal("Success", Shown("btnLB_SetAddress_SN", "lblLB_SetAddress_SN"))
         Assert.Equal("21", Shown("btnLB_GetAddress_SN", "lblLB_GetAddress_SN"))
         Ctl(Of NumericUpDown)(form, "udAddress").Value = 21
